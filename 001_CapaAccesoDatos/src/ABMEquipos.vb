@@ -1,0 +1,45 @@
+Imports System.Data.SqlClient
+Imports CapaAccesoDatos.ProveedorDeDatos
+
+Public Class ABMEquipos
+    Inherits Conexion
+
+    ''' <summary>
+    ''' Only equipment with IDEstado '1' is listed, sorted by model.
+    ''' </summary>
+    Public Shared StringComboEquipos As String = "SELECT Modelo, Descripcion, IDEquipo FROM Equipos WHERE IDEstado='1' ORDER BY Modelo ASC"
+
+    Public Shared StringTabla As String = "Equipos"
+
+#Region "Metodos Generales"
+    Public Shared Function ObtenerId(ByVal pTabla As String) As Integer
+        Dim cmd As SqlCommand
+        Dim dato As Object
+        Try
+
+            mCon = New SqlConnection(StrConnection)
+            ' pTabla goes straight into the FROM clause, so it must name a table with an IDEquipo
+            ' column.
+            cmd = New SqlCommand("SELECT MAX(IDEquipo) FROM " & pTabla, mCon)
+            If mCon.State <> ConnectionState.Open Then
+                mCon.ConnectionString = StrConnection
+                mCon.Open()
+            End If
+            dato = cmd.ExecuteScalar
+            ' An empty table gives NULL from MAX, which is read as 0.
+            If dato Is DBNull.Value Then
+                dato = 0
+            End If
+            Return dato
+        Catch ex As Exception
+            ' A failure also returns 0, the same as an empty table.
+            MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
+            Return 0
+        Finally
+            mCon.Close()
+            mCon.Dispose()
+        End Try
+    End Function
+#End Region
+
+End Class

@@ -1,0 +1,348 @@
+Imports CapaAccesoDatos
+Imports System.Data.SqlClient
+Imports System.Data.OleDb
+
+Partial Public Class Clientes
+#Region "Declaraciones"
+
+    Inherits Persona
+    Private mRazonSocial As String
+    Private mDireccion As String
+    Public mTelefono As String
+    Private mNumero As String
+    Private mTipo As String
+    Private mCorreo As String
+    Private mFechaAlta As String
+    Private mVendedor As String
+    Private mFantasia As String
+    Public mSectorCliente As String
+    ''' <summary>
+    ''' One counter shared by this class and by the id functions of Contacto, Descuentos and
+    ''' Direccion. While it is 0, the next ObtenerProximoId call reads the table's current value.
+    ''' </summary>
+    Protected Shared ProximoId As Integer
+    Private mId As Integer
+    Public Shared mIDcli As Integer
+    Public dataset As New DataSet
+    Public datasetc As New DataSet
+    Public datasett As New DataSet
+    Public datasetCliente As New DataSet
+    Public Adapter As SqlDataAdapter
+
+#End Region
+
+#Region "Propiedades"
+    Public Overridable ReadOnly Property IdCliente() As Integer
+        Get
+            Return mId
+        End Get
+    End Property
+    Public Property RazonSocial() As String
+        Get
+            Return mRazonSocial
+        End Get
+        Set(ByVal pRazonSocial As String)
+            mRazonSocial = pRazonSocial
+        End Set
+    End Property
+    Public Property Fantasia() As String
+        Get
+            Return mFantasia
+        End Get
+        Set(ByVal pFantasia As String)
+            mFantasia = pFantasia
+        End Set
+    End Property
+    Public Property Direccion() As String
+        Get
+            Return mDireccion
+        End Get
+        Set(ByVal pDireccion As String)
+            mDireccion = pDireccion
+        End Set
+    End Property
+    Public Property SectorCliente() As String
+        Get
+            Return mSectorCliente
+        End Get
+        Set(ByVal pSectorCliente As String)
+            mSectorCliente = pSectorCliente
+        End Set
+    End Property
+    Public Property Telefono() As String
+        Get
+            Return mTelefono
+        End Get
+        Set(ByVal pTelefono As String)
+            mTelefono = pTelefono
+        End Set
+    End Property
+    Public Property Tipo() As String
+        Get
+            Return mTipo
+        End Get
+        Set(ByVal pTipo As String)
+            mTipo = pTipo
+        End Set
+    End Property
+    Public Property Numero() As String
+        Get
+            Return mNumero
+        End Get
+        Set(ByVal Numero As String)
+            mNumero = Numero
+        End Set
+    End Property
+    Public Property Emails() As String
+        Get
+            Return mCorreo
+        End Get
+        Set(ByVal pEmails As String)
+            mCorreo = pEmails
+        End Set
+    End Property
+    Public Property FechaAlta() As String
+        Get
+            Return mFechaAlta
+        End Get
+        Set(ByVal pFechaAlta As String)
+            mFechaAlta = pFechaAlta
+        End Set
+    End Property
+    Public Property Vendedor() As String
+        Get
+            Return mVendedor
+        End Get
+        Set(ByVal pVendedor As String)
+            mVendedor = pVendedor
+        End Set
+    End Property
+
+#End Region
+#Region "Constructores"
+
+    Public Sub New(ByVal pId As Integer)
+
+        mId = pId
+        CargarClientes()
+
+    End Sub
+
+    Public Sub New()
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the contact fields Nombre, Apellido, Sector and Email, not the client fields, so
+    ''' IdCliente stays 0.
+    ''' </summary>
+    Public Sub New(ByVal pDr As DataRow)
+
+        MostrarContacto(pDr)
+
+    End Sub
+
+#End Region
+
+#Region "Métodos"
+
+#Region "Clientes"
+    ''' <summary>
+    ''' True only when Integridad.ComprobarCliente accepts RazonSocial.
+    ''' </summary>
+    Public Function ValidarCliente() As Boolean
+
+        If Integridad.ComprobarCliente(Me.RazonSocial) Then
+            ValidarCliente = True
+        Else
+            Return False
+        End If
+
+    End Function
+
+    Public Overridable Sub MostrarCliente(ByVal pDr As DataRow)
+        ' A missing column or a null value raises an exception that is caught here. A message box
+        ' is shown, fields assigned before the failure keep their new values, and nothing is
+        ' rethrown.
+        Try
+            mId = pDr("IDCliente")
+            mRazonSocial = pDr("RazonSocial")
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same as MostrarCliente, plus FechaAlta taken from the FechaIngreso column.
+    ''' </summary>
+    Public Overridable Sub MostrarClientexOrden(ByVal pDr As DataRow)
+        Try
+            mId = pDr("IDCliente")
+            mRazonSocial = pDr("RazonSocial")
+            mFechaAlta = pDr("FechaIngreso")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Maps other column names: Nombre goes to RazonSocial and Domicilio goes to Direccion.
+    ''' </summary>
+    Public Overridable Sub MostrarClienteBAS(ByVal pDr As DataRow)
+        Try
+            mId = pDr("IDCliente")
+            mRazonSocial = pDr("Nombre")
+            mFantasia = pDr("Fantasia")
+            mDireccion = pDr("Domicilio")
+            mLocalidad = pDr("Localidad")
+            mTelefono = pDr("Telefono")
+            mCorreo = pDr("Email")
+            mFechaAlta = pDr("FechaAlta")
+            mVendedor = pDr("Vendedor")
+
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' mId of 0 means a record not yet saved: it gets a new id and is inserted with IDEstado '1'.
+    ''' Otherwise only RazonSocial is updated.
+    ''' </summary>
+    Public Overridable Sub GuardarCliente()
+
+        Dim lStrSql As String
+
+        If mId = 0 Then
+
+            ' mId is assigned before the insert runs. If the insert then fails, mId keeps the new
+            ' id, so a second call issues an UPDATE.
+            mId = ObtenerProximoId()
+            ' Single quotes are doubled so the value stays inside the SQL string literal; a'b
+            ' becomes a''b.
+            lStrSql = "INSERT INTO Clientes (IDCliente, RazonSocial, IDEstado) VALUES (" & mId & ",'" & _
+                      Replace(mRazonSocial, "'", "''") & "','1')"
+
+
+        Else
+
+
+            lStrSql = "UPDATE Clientes SET RazonSocial = '" & Replace(mRazonSocial, "'", "''") & "' WHERE IDCliente = " & mId
+
+        End If
+
+        Try
+
+            ProveedorDeDatos.Conexion.ExecuteNonQuery(lStrSql)
+
+        Catch ex As Exception
+
+            ' Callers get one exception type, with the database error as the inner exception.
+            Throw New ApplicationException("Fallo al insertar o modificar el cliente", ex)
+
+        End Try
+
+    End Sub
+
+    Public Overridable Sub EliminarCliente()
+
+        ' An id of zero or below means the record was never saved, so deleting is refused.
+        If mId > 0 Then
+
+            Try
+
+                ProveedorDeDatos.Conexion.ExecuteNonQuery("DELETE FROM Clientes WHERE IDCliente = " & mId)
+
+            Catch ex As Exception
+
+                Throw New ApplicationException("Fallo al borrar el cliente", ex)
+
+            End Try
+
+        Else
+
+            Throw New ApplicationException("Se intentó eliminar un cliente sin Id especificado")
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The table is queried only while the shared counter is 0; later calls just increment it.
+    ''' Example: a table value of 41 gives 42, and the next call gives 43 without another query.
+    ''' </summary>
+    Private Shared Function ObtenerProximoId() As Integer
+
+        'Obtiene el próximo Id válido el vez de un Identity para poder conservar el Id secuencial
+        Dim lProximoId As Object
+
+        If ProximoId = 0 Then
+
+            lProximoId = ABMClientes.ObtenerId("Clientes")
+            If lProximoId Is DBNull.Value Then ' Identity devuelve DBNull si no hay filas
+                ProximoId = 0
+            Else
+                ProximoId = CInt(lProximoId)
+            End If
+
+        End If
+
+        ProximoId += 1
+
+        Return ProximoId
+
+    End Function
+
+#End Region
+
+#Region "Contactos"
+
+    ''' <summary>
+    ''' Reads Calle, Nro, Dpto, Piso, Localidad and Provincia. Errors are handled as in
+    ''' MostrarCliente.
+    ''' </summary>
+    Public Overridable Sub MostrarDireccion(ByVal pDr As DataRow)
+        Try
+            mCalle = pDr("Calle")
+            mNro = pDr("Nro")
+            mDpto = pDr("Dpto")
+            mPiso = pDr("Piso")
+            mLocalidad = pDr("Localidad")
+            mProvincia = pDr("Provincia")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' Same error handling as MostrarCliente: a message box is shown and nothing is rethrown.
+    ''' </summary>
+    Public Overridable Sub MostrarContacto(ByVal pgDr As DataRow)
+        Try
+            mNombre = pgDr("Nombre")
+            mApellido = pgDr("Apellido")
+            mSector = pgDr("Sector")
+            mEmail = pgDr("Email")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Public Overridable Sub MostrarTelefono(ByVal pDr As DataRow)
+        Try
+            mTipo = pDr("Tipo")
+            mNumero = pDr("Numero")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#End Region
+
+
+End Class

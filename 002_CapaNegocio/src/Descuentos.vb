@@ -1,0 +1,161 @@
+Imports CapaAccesoDatos
+Imports System.Data.SqlClient
+Imports System.Data.OleDb
+
+Public Class Descuentos
+
+    Inherits Clientes
+
+#Region "Declaraciones"
+
+    Private mDescMO As String
+    Private mDescREP As String
+    Private mRazonSocial As String
+    ''' <summary>
+    ''' Client the discount belongs to; written to IDCliente.
+    ''' </summary>
+    Public mIdDescCli As Integer = 0
+    Public mId As Integer
+    Public datasetDescuento As New DataSet
+
+#End Region
+#Region "Propiedades"
+    ''' <summary>
+    ''' Returns this class's own mId, which holds IDDescuentos, not the client id.
+    ''' </summary>
+    Public Overrides ReadOnly Property IdCliente() As Integer
+        Get
+            Return mId
+        End Get
+    End Property
+    Public Property DescMO() As String
+        Get
+            Return mDescMO
+        End Get
+        Set(ByVal pDescMO As String)
+
+            mDescMO = pDescMO
+
+
+        End Set
+    End Property
+    Public Property RazonSocialCliente() As String
+
+        Get
+            Return mRazonSocial
+        End Get
+        Set(ByVal pRazonSocialCliente As String)
+
+            mRazonSocial = pRazonSocialCliente
+
+
+        End Set
+    End Property
+    Public Property DescREP() As String
+        Get
+            Return mDescREP
+        End Get
+        Set(ByVal pDescREP As String)
+
+            mDescREP = pDescREP
+
+
+        End Set
+    End Property
+#End Region
+#Region "Constructor"
+
+    Public Sub New()
+
+    End Sub
+
+
+#End Region
+
+#Region "Métodos"
+    ''' <summary>
+    ''' Sets only the client id and the discount values; mId keeps its current value.
+    ''' </summary>
+    Public Overridable Sub MostrarDesCli(ByVal pDr As DataRow)
+        Try
+            mIdDescCli = pDr("IDCliente")
+            mDescMO = pDr("DescMO")
+            mDescREP = pDr("DescRep")
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Public Overridable Sub MostrarDescuentos(ByVal pDr As DataRow)
+        Try
+            mId = pDr("IDDescuentos")
+            mIdDescCli = pDr("IDCliente")
+            mDescMO = pDr("DescMO")
+            mDescREP = pDr("DescRep")
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' mId of 0 inserts a new row. Otherwise the row whose IDDescuentos equals mId is updated,
+    ''' including its IDCliente.
+    ''' </summary>
+    Public Overridable Sub GuardarDescuentos()
+
+        Dim lStrSql As String
+
+        If mId = 0 Then
+
+            ' mId keeps the new id even if the insert fails.
+            mId = ObtenerProximoId()
+            lStrSql = "INSERT INTO DescuentoCliente (IDDescuentos, IDCliente, DescMO, DescRep) VALUES (" & mId & ",'" & _
+                       mIdDescCli & "', '" & Replace(mDescMO, "'", "''") & "', '" & Replace(mDescREP, "'", "''") & "')"
+
+
+        Else
+
+            lStrSql = "UPDATE DescuentoCliente SET DescMO = '" & Replace(mDescMO, "'", "''") & "' , DescREP = '" & Replace(mDescREP, "'", "''") & "' , IDCliente = '" & mIdDescCli & "'  WHERE IDDescuentos = " & mId
+
+        End If
+
+        Try
+
+            ProveedorDeDatos.Conexion.ExecuteNonQuery(lStrSql)
+
+        Catch ex As Exception
+
+            Throw New ApplicationException("Fallo al insertar o modificar descuento a cliente", ex)
+
+        End Try
+
+    End Sub
+
+
+    Private Shared Function ObtenerProximoId() As Integer
+
+        'Obtiene el próximo Id válido el vez de un Identity para poder conservar el Id secuencial
+        Dim lProximoId As Object
+
+        ' DescuentoCliente is read only while the counter shared with Clientes is 0. A nonzero
+        ' value already set by another class is incremented as it is.
+        If Clientes.ProximoId = 0 Then
+
+            lProximoId = ABMClientes.ObtenerId("DescuentoCliente")
+            If lProximoId Is DBNull.Value Then ' Identity devuelve DBNull si no hay filas
+                Clientes.ProximoId = 0
+            Else
+                Clientes.ProximoId = CInt(lProximoId)
+            End If
+
+        End If
+
+        Clientes.ProximoId += 1
+
+        Return Clientes.ProximoId
+
+    End Function
+
+#End Region
+End Class
