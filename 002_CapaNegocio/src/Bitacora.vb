@@ -80,6 +80,19 @@ Partial Public Class Bitacora
     End Function
 
 
+    Public Overridable Sub CargarBitacora()
+        If (mId > 0) Then
+            Dim ds As DataSet = Conexion.ExecuteDataset(ABMBitacora.StringCargarBitacora & " AND IDBitacora = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarDatosBitacora(ds.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar la Bitacora")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar la Bitacora sin Id especificado")
+        End If
+    End Sub
+
     Public Overridable Sub MostrarDatosBitacora(ByVal pDr As DataRow)
         Try
 

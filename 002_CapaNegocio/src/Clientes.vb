@@ -160,6 +160,27 @@ Partial Public Class Clientes
 
     End Function
 
+    Public Overridable Sub CargarClientes()
+
+        Dim lDs As DataSet
+
+        If mId > 0 Then
+
+            lDs = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT IDCliente, RazonSocial, IDEstado FROM Clientes WHERE IDCliente = " & mId)
+            If Not IsNothing(lDs) AndAlso lDs.Tables.Count > 0 AndAlso lDs.Tables(0).Rows.Count > 0 Then
+                MostrarCliente(lDs.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el cliente")
+            End If
+
+        Else
+
+            Throw New ApplicationException("Se intentó cargar un cliente sin Id especificado")
+
+        End If
+
+    End Sub
+
     Public Overridable Sub MostrarCliente(ByVal pDr As DataRow)
         ' A missing column or a null value raises an exception that is caught here. A message box
         ' is shown, fields assigned before the failure keep their new values, and nothing is

@@ -125,6 +125,19 @@ Partial Public Class Equipos
     ''' Tipo is not read here. A DBNull or missing column stops at that field and shows a message,
     ''' and the values read before it stay.
     ''' </summary>
+    Public Overridable Sub CargarEquipo()
+        If mId > 0 Then
+            Dim ds As DataSet = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT Modelo, Descripcion, IDEquipo FROM Equipos WHERE IDEquipo = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarEquipo(ds.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el Equipo")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar un equipo sin Id especificado")
+        End If
+    End Sub
+
     Public Overridable Sub MostrarEquipo(ByVal pDr As DataRow)
         Try
 

@@ -307,6 +307,21 @@ Partial Public Class EquiposActivos
         End Try
     End Function
 
+    Public Overridable Sub CargarReparaciones()
+        If mId > 0 Then
+            ' The list SQL for one repair, whatever its state.
+            Dim ds As DataSet = CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteDataset(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, "E.Estado<>'S' AND E.Estado<>'U'", "RE.IDReparacion = " & mId))
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarEquipo(ds.Tables(0).Rows(0))
+                mFechaInforme = mEgreso
+            Else
+                Throw New ApplicationException("Fallo al cargar la Reparacion")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar una Reparacion sin Id especificado")
+        End If
+    End Sub
+
     ''' <summary>
     ''' Columns read without a DBNull check (Numero, Serie, Descripcion, Modelo, FechaIngreso,
     ''' Falla, Observaciones) must not be null. A null or missing column throws, the error is shown

@@ -16,7 +16,7 @@ Public Class Mercaderia
         ' in practice is the first call.
         If (ProximoId = Nothing) Then
 
-            Dim id = ABMMercaderia.ObtenerId("IngresoMercaderia")
+            Dim id As Object = ABMMercaderia.ObtenerId("IngresoMercaderia")
 
             ' A DBNull result starts numbering at 1, and a stored 41 gives 42.
             If id Is DBNull.Value Then

@@ -249,6 +249,40 @@ Partial Public Class Persona
         End Try
     End Sub
 
+    Public Overridable Sub Cargar()
+
+        Dim lDs As DataSet
+
+        If mId > 0 Then
+
+            lDs = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT U.IDUsuario, U.Nombre, U.Apellido, U.Email, U.Usuario, U.Clave, DU.Calle, DU.Nro, DU.Dpto, DU.Piso, DU.Localidad, DU.Provincia FROM Usuarios as U, DireccionUsuarios as DU WHERE U.IDUsuario=DU.IDUsuario AND U.IDUsuario = " & mId)
+            If Not IsNothing(lDs) AndAlso lDs.Tables.Count > 0 AndAlso lDs.Tables(0).Rows.Count > 0 Then
+                MyClass.Cargar(lDs.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el Usuario")
+            End If
+
+        Else
+
+            Throw New ApplicationException("Se intentó cargar un Usuario sin Id especificado")
+
+        End If
+
+    End Sub
+
+    Public Overridable Sub Cargar(ByVal pId As Integer)
+
+        Dim lDs As DataSet
+
+        mId = pId
+        ' MyClass: Usuarios overrides Cargar(DataRow) and calls back here.
+        lDs = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT U.IDUsuario, U.Nombre, U.Apellido, U.Email, U.Usuario, U.Clave, DU.Calle, DU.Nro, DU.Dpto, DU.Piso, DU.Localidad, DU.Provincia FROM Usuarios as U, DireccionUsuarios as DU WHERE U.IDUsuario=DU.IDUsuario AND U.IDUsuario = " & pId)
+        If Not IsNothing(lDs) AndAlso lDs.Tables.Count > 0 AndAlso lDs.Tables(0).Rows.Count > 0 Then
+            MyClass.Cargar(lDs.Tables(0).Rows(0))
+        End If
+
+    End Sub
+
     Public Overridable Sub Eliminar()
 
         If mId > 0 Then

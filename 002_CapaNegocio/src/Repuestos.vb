@@ -162,6 +162,20 @@ Partial Public Class Repuestos
 
     End Function
 
+    Public Overridable Sub CargarRepuestos()
+        If (mId > 0) Then
+            Dim ds As DataSet = Conexion.ExecuteDataset(ABMRepuestos.StringMostrarRepuestos & "AND R.IDRepuesto = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarRepuesto(ds.Tables(0).Rows(0))
+                mId1 = mId
+            Else
+                Throw New ApplicationException("Fallo al cargar el Repuesto")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar un Repuesto sin Id especificado")
+        End If
+    End Sub
+
     ''' <summary>
     ''' Failures show a message box and are not rethrown; fields after the failing column keep
     ''' earlier values.

@@ -73,6 +73,20 @@ Partial Public Class Tareas
 
     End Function
 
+    Public Overridable Sub CargarTarea()
+        If (mId > 0) Then
+            Dim ds As DataSet = Conexion.ExecuteDataset(ABMTareas.StringMostrarTareas & " WHERE IDTarea = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarTarea(ds.Tables(0).Rows(0))
+                mIDEquipo = ds.Tables(0).Rows(0).Item("IDEquipo")
+            Else
+                Throw New ApplicationException("Fallo al cargar la Tarea")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar una Tarea sin Id especificado")
+        End If
+    End Sub
+
     ''' <summary>
     ''' Sets only Id and Descripcion; IDEquipo keeps its value. Errors go to a message box and are
     ''' not rethrown.

@@ -111,6 +111,27 @@ Partial Public Class Telefono
         Return Replace(pValor, "'", "''")
     End Function
 
+    Public Overridable Sub Cargar()
+
+        Dim lDs As DataSet
+
+        If mId > 0 Then
+
+            lDs = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT IDTelefono, Tipo, Nro, IDUsuario FROM TelefonoUsuarios WHERE IDTelefono = " & mId)
+            If Not IsNothing(lDs) AndAlso lDs.Tables.Count > 0 AndAlso lDs.Tables(0).Rows.Count > 0 Then
+                Cargar(lDs.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el teléfono")
+            End If
+
+        Else
+
+            Throw New ApplicationException("Se intentó cargar un teléfono sin Id especificado")
+
+        End If
+
+    End Sub
+
     Public Overridable Sub Cargar(ByVal pDr As DataRow)
 
         Try

@@ -1,0 +1,3 @@
+Public Class Encriptar
+
+End Class
