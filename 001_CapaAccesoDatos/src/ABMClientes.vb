@@ -16,6 +16,11 @@ Public Class ABMClientes
     'Se utiliza para Cargar Los descuentos de los clientes
     Public Shared StringDescuentoClientes As String = "SELECT C.RazonSocial, C.IDCliente, C.IDEstado, DC.DescMO, DC.DescRep  FROM Clientes as C LEFT JOIN DescuentoCliente as DC ON C.IDCliente=DC.IDCliente WHERE C.RazonSocial LIKE '%' GROUP BY  C.RazonSocial, C.IDCliente, C.IDEstado, DC.DescMO, DC.DescRep ORDER BY C.RazonSocial ASC"
 
+    'Direcciones, contactos y telefonos de un cliente (@IDCliente)
+    Public Shared StringDireccionesCliente As String = "SELECT IDCliente, IDDireccion, Calle, Nro, Dpto, Piso, Localidad, Provincia FROM DireccionClientes WHERE IDCliente = @IDCliente"
+    Public Shared StringContactosCliente As String = "SELECT IDContacto, Nombre, IDCliente, Apellido, Sector, Email FROM ContactoClientes WHERE IDCliente = @IDCliente"
+    Public Shared StringTelefonosCliente As String = "SELECT IDCliente, IDTelefono, Tipo, Numero FROM TelefonoClientes WHERE IDCliente = @IDCliente"
+
     Public Shared StringTabla As String = "Clientes"
     ''' <summary>
     ''' Holds the same two tables as the FROM of StringComboClientesBAS.

@@ -64,6 +64,13 @@ Partial Public Class Bitacora
 
     '--Funciones
 
+    Public Function MostrarBitacora() As DataSet
+        Adapter = New SqlDataAdapter(ABMBitacora.StringCargarBitacora, Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMBitacora.StringTabla)
+        Return dataset
+    End Function
+
     Public Function ConsultaEntreFechas(ByVal fechadesde As Date, ByVal fechahasta As Date) As System.Data.DataTable
         Dim tabla As New DataTable
 

@@ -137,6 +137,14 @@ Public Class CNEquipo
         Return ProximoId
     End Function
 
+    Public Function VerCNPorEquipo() As DataSet
+        Adapter = New SqlDataAdapter("SELECT IDEquipo, IDEquipoCN, Codigo FROM EquiposCN WHERE IDEquipo = @IDEquipo", ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDEquipo", mId)
+        DatasetEquipos.Clear()
+        Adapter.Fill(DatasetEquipos, ABMRepuestos.StringEquiposCN)
+        Return DatasetEquipos
+    End Function
+
     Public Overridable Sub MostrarCN(ByVal pDr As DataRow)
         Try
             ' Values are converted implicitly. A DBNull or missing column stops here and shows the

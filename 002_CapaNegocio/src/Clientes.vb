@@ -316,6 +316,62 @@ Partial Public Class Clientes
 
     End Function
 
+    Public Function MostrarClientes() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringComboClientes, ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMClientes.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function MostrarDescuentoClientes() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringDescuentoClientes, ProveedorDeDatos.Conexion.StrConnection)
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaDescCli)
+        Return datasetCliente
+    End Function
+
+    Public Function BuscarCliente() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringDescuentoClientes, "LIKE '%'", "LIKE @RazonSocial"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@RazonSocial", mRazonSocial & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaDescCli)
+        Return datasetCliente
+    End Function
+
+    Public Sub BuscarClientexOrden()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT C.IDCliente, C.RazonSocial, OS.FechaIngreso FROM Clientes as C, OrdenServicio as OS WHERE OS.IDCliente=C.IDCliente AND OS.Numero = @Numero", ProveedorDeDatos.Conexion.StrConnection)
+        ' The order number travels in Numero.
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", If(mNumero, ""))
+        Adapter.Fill(lDs)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            MostrarClientexOrden(lDs.Tables(0).Rows(0))
+        End If
+    End Sub
+
+    Public Function MostrarClientesBAS() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringComboClientesBAS, ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMClientes.StringTablaBAS)
+        Return dataset
+    End Function
+
+    Public Function BuscarClienteBAS() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringComboClientesBAS, " ORDER BY", " AND C.Nombre LIKE @Nombre ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Nombre", mRazonSocial & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaBAS)
+        Return datasetCliente
+    End Function
+
+    Public Function BuscarClienteBASFantasia() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringComboClientesBAS, " ORDER BY", " AND C.Fantasia LIKE @Fantasia ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Fantasia", mFantasia & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaBAS)
+        Return datasetCliente
+    End Function
+
 #End Region
 
 #Region "Contactos"
@@ -360,6 +416,48 @@ Partial Public Class Clientes
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    ' Direcciones, contactos y telefonos del cliente cargado (mId), del cliente en IdUsuario (...2)
+    ' o del cliente compartido mIDcli (orden de ingreso).
+    Public Function MostrarDirecciones() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringDireccionesCliente, mId, dataset, ABMClientes.StringTablaDirecciones)
+    End Function
+
+    Public Function MostrarContactos() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, mId, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonos() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, mId, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Public Function MostrarDirecciones2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringDireccionesCliente, IdUsuario, dataset, ABMClientes.StringTablaDirecciones)
+    End Function
+
+    Public Function MostrarContactos2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, IdUsuario, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonos2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, IdUsuario, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Public Function MostrarContactosOrdenIngreso() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, mIDcli, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonosContacto() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, mIDcli, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Private Function LlenarDelCliente(ByVal pSql As String, ByVal pIdCliente As Integer, ByVal pDs As DataSet, ByVal pTabla As String) As DataSet
+        Adapter = New SqlDataAdapter(pSql, ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", pIdCliente)
+        pDs.Clear()
+        Adapter.Fill(pDs, pTabla)
+        Return pDs
+    End Function
 
 #End Region
 

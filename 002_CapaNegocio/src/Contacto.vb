@@ -126,6 +126,16 @@ Public Class Contacto
     ''' mId of 0 inserts a new row with mIDreferencia as IDCliente. Otherwise the row whose
     ''' IDContacto equals mId is updated, and its IDCliente is left unchanged.
     ''' </summary>
+    Public Sub BuscarContactosBAS()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT IDCliente, Nombre, Email, Observacion, Telefono FROM ContactosBAS WHERE IDCliente = @IDCliente", ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", CInt(mId))
+        Adapter.Fill(lDs, ABMClientes.StringTablaBASContractos)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            MostrarContactoBAS(lDs.Tables(0).Rows(0))
+        End If
+    End Sub
+
     Public Overridable Sub GuardarContacto()
 
         Dim lStrSql As String

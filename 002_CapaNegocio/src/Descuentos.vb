@@ -98,6 +98,30 @@ Public Class Descuentos
         End Try
     End Sub
 
+    Public Sub BuscarDescuento()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT IDDescuentos, IDCliente, DescMO, DescRep FROM DescuentoCliente WHERE IDCliente = @IDCliente", ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", mIdDescCli)
+        Adapter.Fill(lDs, ABMClientes.StringTablaDescuentos)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            MostrarDescuentos(lDs.Tables(0).Rows(0))
+        End If
+    End Sub
+
+    Public Sub BuscarDescuentoCliente()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT DC.IDCliente, DC.DescMO, DC.DescRep FROM Clientes as C, DescuentoCliente as DC WHERE C.IDCliente=DC.IDCliente AND C.RazonSocial = @RazonSocial", ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@RazonSocial", If(mRazonSocial, ""))
+        Adapter.Fill(lDs, ABMClientes.StringTablaDescuentos)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            MostrarDesCli(lDs.Tables(0).Rows(0))
+        Else
+            ' Sin descuento cargado: 0 %
+            mDescMO = "0"
+            mDescREP = "0"
+        End If
+    End Sub
+
     ''' <summary>
     ''' mId of 0 inserts a new row. Otherwise the row whose IDDescuentos equals mId is updated,
     ''' including its IDCliente.

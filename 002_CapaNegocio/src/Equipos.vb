@@ -89,6 +89,14 @@ Partial Public Class Equipos
 
     End Function
 
+    Public Function BuscarEquipo() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(ABMEquipos.StringComboEquipos, " ORDER BY", " AND Modelo = @Modelo ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Modelo", If(mEquipo, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMEquipos.StringTabla)
+        Return dataset
+    End Function
+
     Public Function ValidarEquipo() As Boolean
         If Integridad.ComprobarEquipo(mEquipo) = True Then
             Return True

@@ -648,5 +648,52 @@ Partial Public Class EquiposActivos
     Public dataset2 As New DataSet
     Public Adapter As SqlClient.SqlDataAdapter
 
+    Public Function MostrarEquipos() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarNumeroOrden() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND CAST(OS.Numero AS integer) = @Numero ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", mNumeroOrden)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarNumeroSerie() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND RE.Serie = @Serie ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Serie", If(mSerie, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarCliente() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND OS.IDCliente = @IDCliente ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", mIDCliente)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function MostrarEquiposDeposito() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(CapaAccesoDatos.ABMReparaciones.StringMostrarEgresos, CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        dataset2.Clear()
+        Adapter.Fill(dataset2, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset2
+    End Function
+
+    Public Function BuscarNumeroSeriexCodigoInforme() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarEgresos, " ORDER BY", " AND CAST(OS.Numero AS integer) = @Numero AND RE.FechaReparacion = @FechaReparacion ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", mNumeroOrden)
+        Adapter.SelectCommand.Parameters.AddWithValue("@FechaReparacion", If(mFechaInforme, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
 
 End Class

@@ -87,6 +87,24 @@ Public Class Ordenes
 
 
 
+    Public Sub BuscarIDOrden()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", If(mNumeroOrden, ""))
+        Adapter.Fill(lDs, ABMOrdenes.StringTabla)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            CargarIDOrden(lDs.Tables(0).Rows(0))
+        End If
+    End Sub
+
+    Public Function BuscarOrdenxCliente() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMOrdenes.StringMostrarOrdenes, " ORDER BY", " WHERE IDCliente = @IDCliente ORDER BY"), Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", IDCliente)
+        dataset1.Clear()
+        Adapter.Fill(dataset1, ABMOrdenes.StringTabla)
+        Return dataset1
+    End Function
+
     Public Overridable Sub CargarOrden(ByVal pDr As DataRow)
         Try
 

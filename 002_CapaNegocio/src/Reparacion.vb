@@ -102,6 +102,15 @@ Public Class Reparacion
         MostrarRepuesto(pDr)
     End Sub
 
+    Public Function VerRepuestoPorEquipoReparado() As DataSet
+        Adapter = New SqlDataAdapter("SELECT ID, NroParte, Descripcion, PrecioVenta, Serie, Orden FROM RepuestosUtilizados WHERE Orden = @Orden AND Serie = @Serie", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Orden", If(mOrden, ""))
+        Adapter.SelectCommand.Parameters.AddWithValue("@Serie", If(mSerie, ""))
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTablaReptilizados)
+        Return DatasetRepuestos
+    End Function
+
     ''' <summary>
     ''' Copies one row's columns into the fields; Id and IDRepuesto are not touched. A DBNull or
     ''' missing column ends the copy at that point, shows a message box and does not rethrow, so the

@@ -198,6 +198,30 @@ Partial Public Class Repuestos
 
     End Sub
 
+    Public Function VerRepuestoPorEquipo() As DataSet
+        ' mId holds the equipment id here.
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi ") & "AND R.IDRepuesto IN (SELECT IDRepuesto FROM EquRep WHERE IDEquipo = @IDEquipo)", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDEquipo", mId)
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
+
+    Public Function TodosRepuestos() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi "), Conexion.StrConnection)
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
+
+    Public Function MostrarNumeroParte() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi ") & "AND R.NroParte LIKE @NroParte", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@NroParte", "%" & mNumeroParte & "%")
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
+
     Public Overridable Sub AsociarRepuesto()
         ' Links part mId1 to equipment mEquipos, so mId1 must be set first, e.g. by Guardar.
         Dim strSQL As String = "INSERT INTO EquRep (IDRepuesto, IDEquipo) VALUES (" & mId1 & ", '" & EscaparSQL(mEquipos) & "')"

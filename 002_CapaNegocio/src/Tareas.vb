@@ -57,9 +57,14 @@ Partial Public Class Tareas
     Public Function MostrarTareas() As DataSet
         Adapter = New SqlDataAdapter(ABMTareas.StringMostrarTareas, Conexion.StrConnection)
         Dim builder As New SqlCommandBuilder(Adapter)
+        dataset.Clear()
         Adapter.Fill(dataset, ABMTareas.StringTabla)
 
         Return dataset
+    End Function
+
+    Public Function VerTareas() As DataSet
+        Return MostrarTareas()
     End Function
     Function ModificarTarea() As Boolean
 
