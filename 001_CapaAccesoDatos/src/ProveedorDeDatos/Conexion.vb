@@ -10,9 +10,9 @@ Public Class Conexion
 
 #End Region
 
-    Public Shared StrConnection As String = "Data Source=sqlserver.example\SQLEXPRESS;" & _
+    Public Shared StrConnection As String = If(System.Configuration.ConfigurationManager.ConnectionStrings("SIGT")?.ConnectionString, "Data Source=sqlserver.example\SQLEXPRESS;" & _
      "User ID=Admin;" & _
-     "Pwd=<password>"
+     "Pwd=<password>")
 
     Public Shared StrConnection2 As String = "Provider=SQLOLEDB;; Data source = sqlserver.example\SQLEXPRESS; initial catalog = SIGT; user id = Admin; password = <password>"
 
