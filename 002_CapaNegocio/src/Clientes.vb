@@ -18,7 +18,7 @@ Partial Public Class Clientes
     Public mSectorCliente As String
     ''' <summary>
     ''' One counter shared by this class and by the id functions of Contacto, Descuentos and
-    ''' Direccion. While it is 0, the next ObtenerProximoId call reads the table's current value.
+    ''' Direccion. Clientes, Contacto and Direccion re-read their table on every call.
     ''' </summary>
     Protected Shared ProximoId As Integer
     Private mId As Integer
@@ -291,14 +291,15 @@ Partial Public Class Clientes
     End Sub
 
     ''' <summary>
-    ''' The table is queried only while the shared counter is 0; later calls just increment it.
-    ''' Example: a table value of 41 gives 42, and the next call gives 43 without another query.
+    ''' The table is queried on every call, as Contacto and Direccion do, because they leave their
+    ''' own last id in the shared counter. Example: a table value of 41 gives 42.
     ''' </summary>
     Private Shared Function ObtenerProximoId() As Integer
 
         'Obtiene el próximo Id válido el vez de un Identity para poder conservar el Id secuencial
         Dim lProximoId As Object
 
+        ProximoId = 0
         If ProximoId = 0 Then
 
             lProximoId = ABMClientes.ObtenerId("Clientes")
