@@ -73,7 +73,18 @@ Partial Public Class Bitacora
 
     Public Function ConsultaEntreFechas(ByVal fechadesde As Date, ByVal fechahasta As Date) As System.Data.DataTable
         Dim tabla As New DataTable
+        Dim todas As New DataTable
+        Dim fecha As Date
 
+        Adapter = New SqlDataAdapter(ABMBitacora.StringCargarBitacora, Conexion.StrConnection)
+        Adapter.Fill(todas)
+        tabla = todas.Clone()
+        ' Fecha es texto dd/MM/yyyy: se compara como fecha, ambos extremos incluidos.
+        For Each fila As DataRow In todas.Rows
+            If Date.TryParseExact(Left(fila("Fecha").ToString(), 10), "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, fecha) AndAlso fecha >= fechadesde.Date AndAlso fecha <= fechahasta.Date Then
+                tabla.ImportRow(fila)
+            End If
+        Next
 
         Return tabla
 
@@ -81,6 +92,11 @@ Partial Public Class Bitacora
 
     Public Function ConsultaFiltroUsuario(ByVal idusu As Integer) As System.Data.DataTable
         Dim tabla As New DataTable
+
+        ' La Bitacora guarda el nombre del usuario, no su id.
+        Adapter = New SqlDataAdapter(ABMBitacora.StringCargarBitacora & " AND Usuario IN (SELECT Usuario FROM Usuarios WHERE IDUsuario = @IDUsuario)", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDUsuario", idusu)
+        Adapter.Fill(tabla)
 
         Return tabla
 
@@ -143,18 +159,14 @@ Partial Public Class Bitacora
 
 
     Public Overridable Sub LimpiarBitacora()
-        If (mId > 0) Then
-            Try
+        Try
 
-                ' Deletes every log row with IDEstado '3', which is the value Guardar writes, not
-                ' only this entry. mId > 0 only checks that this object has an id.
-                Conexion.ExecuteNonQuery("DELETE FROM Bitacora WHERE IDEstado = '3'")
-            Catch ex As Exception
-                Throw New ApplicationException("Fallo al limpiar la Bitacora", ex)
-            End Try
-        Else
-            Throw New ApplicationException("Se intentó un registro de la Bitacora sin Id especificado")
-        End If
+            ' Deletes every log row with IDEstado '3', which is the value Guardar writes, not
+            ' only this entry, so it needs no id (FormBitacora calls it on a new Bitacora).
+            Conexion.ExecuteNonQuery("DELETE FROM Bitacora WHERE IDEstado = '3'")
+        Catch ex As Exception
+            Throw New ApplicationException("Fallo al limpiar la Bitacora", ex)
+        End Try
 
     End Sub
 
