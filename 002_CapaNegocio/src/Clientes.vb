@@ -18,7 +18,7 @@ Partial Public Class Clientes
     Public mSectorCliente As String
     ''' <summary>
     ''' One counter shared by this class and by the id functions of Contacto, Descuentos and
-    ''' Direccion. While it is 0, the next ObtenerProximoId call reads the table's current value.
+    ''' Direccion. Clientes, Contacto and Direccion re-read their table on every call.
     ''' </summary>
     Protected Shared ProximoId As Integer
     Private mId As Integer
@@ -160,6 +160,27 @@ Partial Public Class Clientes
 
     End Function
 
+    Public Overridable Sub CargarClientes()
+
+        Dim lDs As DataSet
+
+        If mId > 0 Then
+
+            lDs = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT IDCliente, RazonSocial, IDEstado FROM Clientes WHERE IDCliente = " & mId)
+            If Not IsNothing(lDs) AndAlso lDs.Tables.Count > 0 AndAlso lDs.Tables(0).Rows.Count > 0 Then
+                MostrarCliente(lDs.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el cliente")
+            End If
+
+        Else
+
+            Throw New ApplicationException("Se intentó cargar un cliente sin Id especificado")
+
+        End If
+
+    End Sub
+
     Public Overridable Sub MostrarCliente(ByVal pDr As DataRow)
         ' A missing column or a null value raises an exception that is caught here. A message box
         ' is shown, fields assigned before the failure keep their new values, and nothing is
@@ -270,14 +291,15 @@ Partial Public Class Clientes
     End Sub
 
     ''' <summary>
-    ''' The table is queried only while the shared counter is 0; later calls just increment it.
-    ''' Example: a table value of 41 gives 42, and the next call gives 43 without another query.
+    ''' The table is queried on every call, as Contacto and Direccion do, because they leave their
+    ''' own last id in the shared counter. Example: a table value of 41 gives 42.
     ''' </summary>
     Private Shared Function ObtenerProximoId() As Integer
 
         'Obtiene el próximo Id válido el vez de un Identity para poder conservar el Id secuencial
         Dim lProximoId As Object
 
+        ProximoId = 0
         If ProximoId = 0 Then
 
             lProximoId = ABMClientes.ObtenerId("Clientes")
@@ -293,6 +315,62 @@ Partial Public Class Clientes
 
         Return ProximoId
 
+    End Function
+
+    Public Function MostrarClientes() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringComboClientes, ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMClientes.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function MostrarDescuentoClientes() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringDescuentoClientes, ProveedorDeDatos.Conexion.StrConnection)
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaDescCli)
+        Return datasetCliente
+    End Function
+
+    Public Function BuscarCliente() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringDescuentoClientes, "LIKE '%'", "LIKE @RazonSocial"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@RazonSocial", mRazonSocial & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaDescCli)
+        Return datasetCliente
+    End Function
+
+    Public Sub BuscarClientexOrden()
+        Dim lDs As New DataSet
+        Adapter = New SqlDataAdapter("SELECT C.IDCliente, C.RazonSocial, OS.FechaIngreso FROM Clientes as C, OrdenServicio as OS WHERE OS.IDCliente=C.IDCliente AND OS.Numero = @Numero", ProveedorDeDatos.Conexion.StrConnection)
+        ' The order number travels in Numero.
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", If(mNumero, ""))
+        Adapter.Fill(lDs)
+        If lDs.Tables(0).Rows.Count > 0 Then
+            MostrarClientexOrden(lDs.Tables(0).Rows(0))
+        End If
+    End Sub
+
+    Public Function MostrarClientesBAS() As DataSet
+        Adapter = New SqlDataAdapter(ABMClientes.StringComboClientesBAS, ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMClientes.StringTablaBAS)
+        Return dataset
+    End Function
+
+    Public Function BuscarClienteBAS() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringComboClientesBAS, " ORDER BY", " AND C.Nombre LIKE @Nombre ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Nombre", mRazonSocial & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaBAS)
+        Return datasetCliente
+    End Function
+
+    Public Function BuscarClienteBASFantasia() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMClientes.StringComboClientesBAS, " ORDER BY", " AND C.Fantasia LIKE @Fantasia ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Fantasia", mFantasia & "%")
+        datasetCliente.Clear()
+        Adapter.Fill(datasetCliente, ABMClientes.StringTablaBAS)
+        Return datasetCliente
     End Function
 
 #End Region
@@ -339,6 +417,48 @@ Partial Public Class Clientes
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    ' Direcciones, contactos y telefonos del cliente cargado (mId), del cliente en IdUsuario (...2)
+    ' o del cliente compartido mIDcli (orden de ingreso).
+    Public Function MostrarDirecciones() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringDireccionesCliente, mId, dataset, ABMClientes.StringTablaDirecciones)
+    End Function
+
+    Public Function MostrarContactos() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, mId, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonos() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, mId, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Public Function MostrarDirecciones2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringDireccionesCliente, IdUsuario, dataset, ABMClientes.StringTablaDirecciones)
+    End Function
+
+    Public Function MostrarContactos2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, IdUsuario, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonos2() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, IdUsuario, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Public Function MostrarContactosOrdenIngreso() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringContactosCliente, mIDcli, datasetc, ABMClientes.StringTablaContactos)
+    End Function
+
+    Public Function MostrarTelefonosContacto() As DataSet
+        Return LlenarDelCliente(ABMClientes.StringTelefonosCliente, mIDcli, datasett, ABMClientes.StringTablaTelefonos)
+    End Function
+
+    Private Function LlenarDelCliente(ByVal pSql As String, ByVal pIdCliente As Integer, ByVal pDs As DataSet, ByVal pTabla As String) As DataSet
+        Adapter = New SqlDataAdapter(pSql, ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", pIdCliente)
+        pDs.Clear()
+        Adapter.Fill(pDs, pTabla)
+        Return pDs
+    End Function
 
 #End Region
 

@@ -89,6 +89,14 @@ Partial Public Class Equipos
 
     End Function
 
+    Public Function BuscarEquipo() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(ABMEquipos.StringComboEquipos, " ORDER BY", " AND Modelo = @Modelo ORDER BY"), ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Modelo", If(mEquipo, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, ABMEquipos.StringTabla)
+        Return dataset
+    End Function
+
     Public Function ValidarEquipo() As Boolean
         If Integridad.ComprobarEquipo(mEquipo) = True Then
             Return True
@@ -125,6 +133,19 @@ Partial Public Class Equipos
     ''' Tipo is not read here. A DBNull or missing column stops at that field and shows a message,
     ''' and the values read before it stay.
     ''' </summary>
+    Public Overridable Sub CargarEquipo()
+        If mId > 0 Then
+            Dim ds As DataSet = ProveedorDeDatos.Conexion.ExecuteDataset("SELECT Modelo, Descripcion, IDEquipo FROM Equipos WHERE IDEquipo = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarEquipo(ds.Tables(0).Rows(0))
+            Else
+                Throw New ApplicationException("Fallo al cargar el Equipo")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar un equipo sin Id especificado")
+        End If
+    End Sub
+
     Public Overridable Sub MostrarEquipo(ByVal pDr As DataRow)
         Try
 

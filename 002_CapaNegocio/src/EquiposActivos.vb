@@ -307,6 +307,21 @@ Partial Public Class EquiposActivos
         End Try
     End Function
 
+    Public Overridable Sub CargarReparaciones()
+        If mId > 0 Then
+            ' The list SQL for one repair, whatever its state.
+            Dim ds As DataSet = CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteDataset(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, "E.Estado<>'S' AND E.Estado<>'U'", "RE.IDReparacion = " & mId))
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarEquipo(ds.Tables(0).Rows(0))
+                mFechaInforme = mEgreso
+            Else
+                Throw New ApplicationException("Fallo al cargar la Reparacion")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar una Reparacion sin Id especificado")
+        End If
+    End Sub
+
     ''' <summary>
     ''' Columns read without a DBNull check (Numero, Serie, Descripcion, Modelo, FechaIngreso,
     ''' Falla, Observaciones) must not be null. A null or missing column throws, the error is shown
@@ -632,6 +647,53 @@ Partial Public Class EquiposActivos
     Public dataset As New DataSet
     Public dataset2 As New DataSet
     Public Adapter As SqlClient.SqlDataAdapter
+
+    Public Function MostrarEquipos() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarNumeroOrden() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND CAST(OS.Numero AS integer) = @Numero ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", mNumeroOrden)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarNumeroSerie() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND RE.Serie = @Serie ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Serie", If(mSerie, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function BuscarCliente() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, " ORDER BY", " AND OS.IDCliente = @IDCliente ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDCliente", mIDCliente)
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
+
+    Public Function MostrarEquiposDeposito() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(CapaAccesoDatos.ABMReparaciones.StringMostrarEgresos, CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        dataset2.Clear()
+        Adapter.Fill(dataset2, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset2
+    End Function
+
+    Public Function BuscarNumeroSeriexCodigoInforme() As DataSet
+        Adapter = New SqlClient.SqlDataAdapter(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarEgresos, " ORDER BY", " AND CAST(OS.Numero AS integer) = @Numero AND RE.FechaReparacion = @FechaReparacion ORDER BY"), CapaAccesoDatos.ProveedorDeDatos.Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@Numero", mNumeroOrden)
+        Adapter.SelectCommand.Parameters.AddWithValue("@FechaReparacion", If(mFechaInforme, ""))
+        dataset.Clear()
+        Adapter.Fill(dataset, CapaAccesoDatos.ABMReparaciones.StringTabla)
+        Return dataset
+    End Function
 
 
 End Class

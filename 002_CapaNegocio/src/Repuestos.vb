@@ -162,6 +162,20 @@ Partial Public Class Repuestos
 
     End Function
 
+    Public Overridable Sub CargarRepuestos()
+        If (mId > 0) Then
+            Dim ds As DataSet = Conexion.ExecuteDataset(ABMRepuestos.StringMostrarRepuestos & "AND R.IDRepuesto = " & mId)
+            If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                MostrarRepuesto(ds.Tables(0).Rows(0))
+                mId1 = mId
+            Else
+                Throw New ApplicationException("Fallo al cargar el Repuesto")
+            End If
+        Else
+            Throw New ApplicationException("Se intentó cargar un Repuesto sin Id especificado")
+        End If
+    End Sub
+
     ''' <summary>
     ''' Failures show a message box and are not rethrown; fields after the failing column keep
     ''' earlier values.
@@ -183,6 +197,30 @@ Partial Public Class Repuestos
 
 
     End Sub
+
+    Public Function VerRepuestoPorEquipo() As DataSet
+        ' mId holds the equipment id here.
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi ") & "AND R.IDRepuesto IN (SELECT IDRepuesto FROM EquRep WHERE IDEquipo = @IDEquipo)", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@IDEquipo", mId)
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
+
+    Public Function TodosRepuestos() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi "), Conexion.StrConnection)
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
+
+    Public Function MostrarNumeroParte() As DataSet
+        Adapter = New SqlDataAdapter(Replace(ABMRepuestos.StringMostrarRepuestos, "PR.Costo ", "PR.Costo, PR.Multi ") & "AND R.NroParte LIKE @NroParte", Conexion.StrConnection)
+        Adapter.SelectCommand.Parameters.AddWithValue("@NroParte", "%" & mNumeroParte & "%")
+        DatasetRepuestos.Clear()
+        Adapter.Fill(DatasetRepuestos, ABMRepuestos.StringTabla)
+        Return DatasetRepuestos
+    End Function
 
     Public Overridable Sub AsociarRepuesto()
         ' Links part mId1 to equipment mEquipos, so mId1 must be set first, e.g. by Guardar.
