@@ -1,5 +1,5 @@
-' The SQL Server stand-in exercised through the program's own data classes and SQL texts
-' (CapaAccesoDatos; CapaNegocio's SQL where that project does not build yet).
+' The SQL Server stand-in exercised through the program's own data classes (CapaAccesoDatos,
+' CapaNegocio) and, where a form sends the SQL itself, the form's SQL text.
 
 Imports System.Data.SqlClient
 Imports CapaAccesoDatos
@@ -14,15 +14,12 @@ Public Class Lecturas
     <Fact>
     Public Sub FillConParametroTraeLasFilasConSusTipos()
         BaseDeDatos.Ejecutar("INSERT INTO Usuarios (IDUsuario, Nombre, Apellido, Email, Usuario, Clave) VALUES (901, 'Ana', 'Paz', 'ana@x', 'anap', 'x')")
-        ' The query of CapaNegocio.Usuarios.CargarNombreApellido.
-        Dim da As New SqlDataAdapter("SELECT Nombre, Apellido, IDUsuario FROM Usuarios WHERE Usuario LIKE @Usuario", Conexion.StrConnection)
-        da.SelectCommand.Parameters.AddWithValue("@Usuario", "anap")
-        Dim ds As New DataSet
-        da.Fill(ds, ABMusuarios.StringTablaUsuarios)
-        Dim filas = ds.Tables(0).Rows
+        ' SqlDataAdapter.Fill with @Usuario.
+        Dim u As New CapaNegocio.Usuarios With {.Usuario = "anap"}
+        Dim filas = u.CargarNombreApellido().Tables(0).Rows
         Assert.Equal(1, filas.Count)
-        Assert.Equal("Paz", filas(0)("Apellido"))
         Assert.Equal(901, filas(0)("IDUsuario"))
+        Assert.Equal("Paz", u.Apellido)
     End Sub
 
     <Fact>
@@ -50,11 +47,17 @@ Public Class Escrituras
 
     <Fact>
     Public Sub ExecuteNonQueryDevuelveLasFilasAfectadas()
-        ' The UPDATE of CapaNegocio.Moneda.InsertarCotizacion, then the dollar rate as the program reads it.
-        Assert.Equal(1, Conexion.ExecuteNonQuery("UPDATE Moneda SET Cotizacion='1234,50', Fecha='02/03/2024'WHERE IDMoneda= 1"))
-        Assert.Equal(0, Conexion.ExecuteNonQuery("UPDATE Moneda SET Cotizacion='1,00', Fecha='02/03/2024'WHERE IDMoneda= 999"))
-        Dim ds = Conexion.ExecuteDataset(ABMReparaciones.StringCotizacionDolar)
-        Assert.Equal("1234,50", ds.Tables(0).Rows(0)("Cotizacion"))
+        Assert.Equal(1, Conexion.ExecuteNonQuery("UPDATE ManoObra SET Dolares='25', Fecha='02/03/2024'WHERE IDManoObra= 1"))
+        Assert.Equal(0, Conexion.ExecuteNonQuery("UPDATE ManoObra SET Dolares='25', Fecha='02/03/2024'WHERE IDManoObra= 999"))
+    End Sub
+
+    <Fact>
+    Public Sub CotizacionSeGuardaYSeLee()
+        Dim m As New CapaNegocio.Moneda With {.Cotizacion = "1234,50", .Fecha = "02/03/2024"}
+        m.InsertarCotizacion()
+        Dim fila = New CapaNegocio.Moneda().CotizacionDolar().Tables(ABMReparaciones.StringMoneda).Rows(0)
+        Assert.Equal("1234,50", fila("Cotizacion"))
+        Assert.Equal("02/03/2024", fila("Fecha"))
     End Sub
 
     <Fact>
@@ -120,15 +123,14 @@ Public Class Respaldo
 
     <Fact>
     Public Sub RestoreDevuelveLosDatosDelBackup()
-        ' BackupRestore sends the path as nvarchar(50).
-        Dim archivo = IO.Path.Combine(bd.Carpeta, "r.bak")
+        ' BackupRestore sends the path as nvarchar(50): it must stay short.
+        Dim respaldo As New CapaNegocio.Backup With {.StringRutaBackup = IO.Path.Combine(bd.Carpeta, "r.bak")}
         Assert.Equal(1, BaseDeDatos.Ejecutar("UPDATE Moneda SET Cotizacion='100,00' WHERE IDMoneda=1"))
-        BackupRestore.RutaBackup = archivo
-        Assert.True(BackupRestore.Backup())
-        Assert.True(IO.File.Exists(archivo))
+        Assert.True(respaldo.HacerBackupBase())
+        Assert.True(IO.File.Exists(respaldo.StringRutaBackup))
         Assert.Equal(1, BaseDeDatos.Ejecutar("UPDATE Moneda SET Cotizacion='200,00' WHERE IDMoneda=1"))
-        BackupRestore.RutaRestore = archivo
-        Assert.True(BackupRestore.Restore())
+        respaldo.StringRutaRestore = respaldo.StringRutaBackup
+        Assert.True(respaldo.HacerRestoreBase())
         Assert.Equal("100,00", Conexion.ExecuteDataset(ABMReparaciones.StringCotizacionDolar).Tables(0).Rows(0)("Cotizacion"))
     End Sub
 End Class
