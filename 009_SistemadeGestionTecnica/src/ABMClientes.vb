@@ -348,10 +348,10 @@ Public Class ABMClientes
                         mclienteABM.GuardarCliente()
 
 
-                        If True Then
+                        If mOperacion = TipoOperacion.Alta Then
                             ' The discount record takes IdCliente after GuardarCliente has run, so
-                            ' it must stay after the save. It is created with zero discounts in
-                            ' both Alta and Modificacion.
+                            ' it must stay after the save. Only a new client gets one, with zero
+                            ' discounts; a rename keeps the client's existing row.
                             Dim desc As New CapaNegocio.Descuentos()
                             desc.mIdDescCli = mclienteABM.IdCliente
                             desc.DescMO = 0

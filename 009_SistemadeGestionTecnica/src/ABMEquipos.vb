@@ -285,6 +285,16 @@ Public Class ABMEquipos
         End If
 
     End Sub
+    ''' <summary>
+    ''' In Modificacion, Guardar is shown only while the model differs from the stored one, as
+    ''' ABMClientes does for its name.
+    ''' </summary>
+    Private Sub txtModelo_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtModelo.TextChanged
+        If mOperacion = TipoOperacion.Modificacion Then
+            btnGuardar.Visible = (txtModelo.Text <> mEquipoABM.Equipo)
+            btnCancelar.Text = If(btnGuardar.Visible, "Cancelar", "Aceptar")
+        End If
+    End Sub
     Private Sub txtCN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCN.Click
         btnAgregar.Enabled = True
         btnEliminar.Enabled = False
