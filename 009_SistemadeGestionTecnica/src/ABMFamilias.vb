@@ -9,7 +9,7 @@ Public Class ABMFamilias
     Private Sub ABMSimpleDesconectado_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim persona As New CapaNegocio.Usuarios
         Dim Cfamilia As New CapaNegocio.Familia
-        CmbUsuarios.DataSource = persona.MostrarUsuarios.Tables(0)
+        CmbUsuarios.DataSource = persona.TraerFamiliasdeUsuario.Tables(0)
         cmbFamilias.DataSource = Cfamilia.MostrarFamilias.Tables(0)
         ' DataSource is typed Object, so Columns is resolved at run time. The caption of the first
         ' column becomes the member each combo displays.
@@ -18,7 +18,7 @@ Public Class ABMFamilias
 
         txtRol.DataBindings.Add("Text", CmbUsuarios.DataSource, "Familia")
         ' Both text boxes bind to the same DataTable as CmbUsuarios, so they share its position
-        ' and follow the selected user. The table from MostrarUsuarios must have the columns
+        ' and follow the selected user. The table from TraerFamiliasdeUsuario has the columns
         ' Familia and Id_Usuario.
         TxtID.DataBindings.Add("Text", CmbUsuarios.DataSource, "Id_Usuario")
         ' TxtID is hidden but still holds the bound id that BtnModificar_Click reads.
@@ -75,6 +75,7 @@ Public Class ABMFamilias
         ' supplies the id. In view mode the click only runs the progress bar.
         If RadioButton2.Checked = True Then
             usuarios.IdUsuario = TxtID.Text
+            CapaAccesoDatos.ABMFamiliaPatentes.AsignarFamilia(cmbFamilias.Text, TxtID.Text)
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Enabled = True

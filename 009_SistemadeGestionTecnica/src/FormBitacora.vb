@@ -61,6 +61,18 @@ Public Class FormBitacora
         Button2.Enabled = False
     End Sub
 
+    Private Sub btnFiltarFechas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFiltarFechas.Click
+        grdBitacora.DataSource = Nothing
+        grdBitacora.DataMember = Nothing
+        grdBitacora.DataSource = oBitacora.ConsultaEntreFechas(CDate(TextBox1.Text), CDate(TextBox2.Text))
+    End Sub
+
+    Private Sub btnFiltrarUsuario_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFiltrarUsuario.Click
+        grdBitacora.DataSource = Nothing
+        grdBitacora.DataMember = Nothing
+        grdBitacora.DataSource = oBitacora.ConsultaFiltroUsuario(CInt(cmbUsuarios.SelectedItem("IDUsuario")))
+    End Sub
+
     Friend Sub ActualizarBitacora()
         grdBitacora.Refresh()
         grdBitacora.DataBindings.Clear()

@@ -233,9 +233,9 @@ Public Class FormReparaciones
         BuscarCliente()
         ColorearGrilla()
         '################### EJECUCION DE NAVEGACION ############################
-        'Cargamos el valor de Razon Social, de la fila seleccionada en la variable FrmIngreso.cliente
+        'Cargamos el valor de Razon Social, de la fila seleccionada en la variable IngresarEquipos.cliente
         ComboBox1.Text = grdClientes.SelectedRows(0).Cells(1).Value
-        FrmIngreso.cliente = ComboBox1.Text
+        IngresarEquipos.cliente = ComboBox1.Text
 
 
         '######################################################################

@@ -306,7 +306,7 @@ Public Class FormServicio
         If rdReparacion.Checked = True Then
             oequiposactivos.Estado = "6"
             oequiposactivos.Tarea = txtTareaRealizada.Text
-            oequiposactivos.FechaInforme = Date.Now.ToString("dd/MM/yyyy")
+            oequiposactivos.FechaEgreso = Date.Now.ToString("dd/MM/yyyy")
             oequiposactivos.ManoObra = TxtTotalMO.Value
             oequiposactivos.Repuestos = TxtTotalRep.Value
             ' The dollar total is labour in dollars plus parts in dollars, and Pesos mirrors it in
@@ -321,7 +321,7 @@ Public Class FormServicio
         If rdPresupuestar.Checked = True Then
             oequiposactivos.Estado = "8"
             oequiposactivos.Tarea = txtTareaRealizada.Text
-            oequiposactivos.FechaInforme = Date.Now.ToString("dd/MM/yyyy")
+            oequiposactivos.FechaEgreso = Date.Now.ToString("dd/MM/yyyy")
             oequiposactivos.ManoObra = TxtTotalMO.Value
             oequiposactivos.Repuestos = TxtTotalRep.Value
             oequiposactivos.Dolares = TxtTotalMO2.Value + TxtTotalRep.Value

@@ -21,6 +21,8 @@ Public Class IngresarEquipos
     Dim oequipos As New Equipos
     Dim oEqActivo As New EquiposActivos
     Dim oCN As New CNEquipo
+    ' Razón Social of the client last picked in FormReparaciones.
+    Public Shared cliente As String
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSalir.Click
 
