@@ -344,7 +344,7 @@ TipoOperacion.Modificacion
                 mRepABM.Estado = txtIDEstado.Text
                 mRepABM.Sector = ComboSector.Text
                 mRepABM.FechaIngreso = txtIngreso.Text
-                mRepABM.FechaEgreso = txtEgreso.Text
+                mRepABM.FechaInforme = txtEgreso.Text
                 mRepABM.Observaciones = txtObservacion.Text
                 mRepABM.Modelo = txtCN.Text
                 mRepABM.ManoObra = Format(Convert.ToDouble((txtPesos.Value)), "0.00")
