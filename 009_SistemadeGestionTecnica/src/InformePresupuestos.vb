@@ -125,6 +125,17 @@ Public Class InformePresupuestos
             txtTecnico = Reporte.ReportDefinition.ReportObjects("txtTecnico")
             txtTecnico.Text = VariablesGlobales.Tecnico
 
+            'Ocultar leyenda precio en dolares
+            If VerDolar = False Then
+                Dim Ocultar As CrystalDecisions.CrystalReports.Engine.TextObject
+                Ocultar = Reporte.ReportDefinition.ReportObjects("text19")
+                Ocultar.Text = ""
+
+                Dim OcultarDolar1 As CrystalDecisions.CrystalReports.Engine.ReportObject
+                OcultarDolar1 = Reporte.ReportDefinition.ReportObjects("Dolar1")
+                OcultarDolar1.ObjectFormat.EnableSuppress = True
+            End If
+
             If TotalDolares = True Then
                 ' Mostar el Total En Dolares
                 Dim txtEuro As CrystalDecisions.CrystalReports.Engine.TextObject
