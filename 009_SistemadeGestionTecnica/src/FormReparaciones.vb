@@ -248,7 +248,7 @@ Public Class FormReparaciones
 
     End Sub
 
-    Private Sub grdReparaciones_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdReparaciones.CellContentDoubleClick
+    Private Sub grdReparaciones_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdReparaciones.CellDoubleClick
 
         ' Cells(7) is the status column (Descripcion). DEPOSITO and APROBADO never reach
         ' FormServicio from here. REPARADO needs a Yes, since continuing deletes the parts loaded

@@ -437,7 +437,7 @@ Public Class FormServicio
 
 
     'Se agrega un TRY Catch a este evento para controlar datos no validos
-    Private Sub grdRepuestos_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdRepuestos.CellContentDoubleClick
+    Private Sub grdRepuestos_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdRepuestos.CellDoubleClick
 
         'Aca calculamos el Dto antes de agregar el repuesto
         Dim montoFinal As String = ""
@@ -491,7 +491,7 @@ Public Class FormServicio
     End Sub
 
 
-    Private Sub grdTareas_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdTareas.CellContentDoubleClick
+    Private Sub grdTareas_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdTareas.CellDoubleClick
 
         Dim ds As DataSet
         Dim ManoObra As New CapaNegocio.ManoObra()

@@ -258,7 +258,7 @@ Public Class IngresarEquipos
         Return Convert.ToString(valor).Replace("'", "''")
     End Function
 
-    Private Sub ComboSucursal_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboSucursal.MouseClick
+    Private Sub ComboSucursal_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboSucursal.MouseDown
 
         txtId.DataBindings.Clear()
         ' Rebinding to the clients table each time makes txtId follow the client selected in
@@ -291,7 +291,7 @@ Public Class IngresarEquipos
         End If
     End Sub
 
-    Private Sub ComboContacto_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboContacto.MouseClick
+    Private Sub ComboContacto_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboContacto.MouseDown
 
         txtId.DataBindings.Clear()
         txtId.DataBindings.Add("Text", ComboClientes.DataSource, "IDCliente")
@@ -321,7 +321,7 @@ Public Class IngresarEquipos
         End If
     End Sub
 
-    Private Sub ComboTelefono_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboTelefono.MouseClick
+    Private Sub ComboTelefono_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ComboTelefono.MouseDown
 
         txtId.DataBindings.Clear()
         txtId.DataBindings.Add("Text", ComboClientes.DataSource, "IDCliente")
