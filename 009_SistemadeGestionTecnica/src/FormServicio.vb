@@ -375,6 +375,8 @@ Public Class FormServicio
         Me.Close()
         Me.Dispose()
         FormReparaciones.Visible = True
+        FormReparaciones.ActualizarGrilla()
+        FormReparaciones.ColorearGrilla()
 
     End Sub
 
