@@ -416,11 +416,11 @@ TipoOperacion.Modificacion
     End Sub
 
     ''' <summary>
-    ''' Refreshes the list on FormReparaciones whenever this form loses focus. mRepABM must not be
-    ''' Nothing here.
+    ''' Refreshes the list on FormReparaciones whenever this form loses focus.
     ''' </summary>
     Private Sub ReparacionesModificar_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        FormReparaciones.grdReparaciones.DataSource = mRepABM.MostrarEquipos
+        FormReparaciones.ActualizarGrilla()
+        FormReparaciones.ColorearGrilla()
     End Sub
 
     Private Sub TextBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIngreso.Click

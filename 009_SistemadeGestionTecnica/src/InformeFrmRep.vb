@@ -45,7 +45,7 @@ Public Class InformeFrmRep
         mRepABM.GuardarObservacion()
         Me.Close()
         Me.Dispose()
-        FormReparaciones.grdReparaciones.DataSource = mRepABM.MostrarEquipos
+        FormReparaciones.ActualizarGrilla()
         FormReparaciones.ColorearGrilla()
         Call MsgBox("La observación interna ha sido ingresada correctamente al sistema. ", MsgBoxStyle.Information, "Información del Sistema")
     End Sub
