@@ -1,12 +1,13 @@
 #!/usr/bin/env bash
-# Starts the SQL Server stand-in (stubs/SqlServerStandIn) on 127.0.0.1:14333, then the program
-# under Mono (inside Xvfb when there is no display). Build first: dotnet build SIGT.slnx
+# Starts the SQL Server stand-in (stubs/SqlServerStandIn) on the port of the program's connection
+# string (127.0.0.1:14333 in App.config), then the program under Mono (inside Xvfb when there is no
+# display). Build first: dotnet build SIGT.slnx
 set -euo pipefail
 root=$(cd "$(dirname "$0")" && pwd)
 out="$root/009_SistemadeGestionTecnica/src/bin/Debug/net48"
 standin="$root/stubs/SqlServerStandIn/bin/Debug/net48/SqlServerStandIn.exe"
 datos="${SIGT_DATOS:-$root/datos}"
-puerto=14333
+puerto=$(grep -o '127\.0\.0\.1,[0-9]*' "$out/SistemadeGestionTecnica.exe.config" | cut -d, -f2)
 export LANG=es_AR.UTF-8 MONO_IOMAP=all
 
 # Repuestos.Guardar reads C:\FOTOS REPUESTOS_2011\default.jpg; under MONO_IOMAP=all that path is

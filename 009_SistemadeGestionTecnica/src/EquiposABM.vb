@@ -5,7 +5,7 @@ Public Class EquiposABM
     'Procedimiento que se ejecuta al inicializar el formulario
     Private Sub Equipos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Establecer el formulario como hijo del Formulario principal
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
 
         ' Configurando la grilla
         With grdEquipos

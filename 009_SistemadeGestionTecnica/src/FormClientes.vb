@@ -13,7 +13,7 @@ Public Class FormClientes
 
     Private Sub Clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
 
         With grdClientes
             .AllowDrop = False

@@ -6,7 +6,7 @@ Public Class FormDolar
     End Sub
 
     Private Sub FormDolar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
         Dim valores As DataSet
         valores = oMoneda.CotizacionDolar
         ' Rows(0) assumes the query returns at least one row; an empty result throws here. Column

@@ -21,7 +21,7 @@ Public Class FormReparaciones
 
     Private Sub Reparaciones_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
         Me.AutoScaleMode = Windows.Forms.AutoScaleMode.Dpi
         With Me.grdClientes  'grilla de clientes para CB de Filtrado
             .AllowDrop = False  'Para evitar que cargue datos con drag&drop

@@ -8,7 +8,7 @@ Public Class FormRepuestos
 
         ' MenuPrincipal is the default form instance, so this screen opens inside the main menu
         ' window.
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
 
         With Me.grdEquipos
             .AllowDrop = False

@@ -7,7 +7,7 @@ Public Class FormTareas
 
     Private Sub Tareas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Makes this screen open as a window inside the main menu window.
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
 
         With grdTareas
             .AllowDrop = False

@@ -44,7 +44,7 @@ Public Class IngresarEquipos
     End Sub
 
     Private Sub IngresarEquipos_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = MenuPrincipal
+        If Me.MdiParent Is Nothing Then Me.MdiParent = MenuPrincipal
 
         ' Enabled only after the first device is added.
         Me.btnGuardar.Enabled = False

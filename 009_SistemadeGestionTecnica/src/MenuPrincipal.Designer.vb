@@ -35,6 +35,8 @@ Partial Class MenuPrincipal
         Me.PatentesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BitacoraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ServicioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PresupuestoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IngresoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VentasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AEVentasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -135,9 +137,19 @@ Partial Class MenuPrincipal
         '
         'InformesToolStripMenuItem
         '
-        Me.InformesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IngresoToolStripMenuItem})
+        Me.InformesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ServicioToolStripMenuItem, Me.PresupuestoToolStripMenuItem, Me.IngresoToolStripMenuItem})
         Me.InformesToolStripMenuItem.Name = "InformesToolStripMenuItem"
         Me.InformesToolStripMenuItem.Text = "Informes"
+        '
+        'ServicioToolStripMenuItem
+        '
+        Me.ServicioToolStripMenuItem.Name = "ServicioToolStripMenuItem"
+        Me.ServicioToolStripMenuItem.Text = "Servicio"
+        '
+        'PresupuestoToolStripMenuItem
+        '
+        Me.PresupuestoToolStripMenuItem.Name = "PresupuestoToolStripMenuItem"
+        Me.PresupuestoToolStripMenuItem.Text = "Presupuesto"
         '
         'IngresoToolStripMenuItem
         '
@@ -261,6 +273,8 @@ Partial Class MenuPrincipal
     Friend WithEvents PatentesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BitacoraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InformesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServicioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PresupuestoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IngresoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VentasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AEVentasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

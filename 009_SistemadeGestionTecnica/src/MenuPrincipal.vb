@@ -10,10 +10,11 @@ Public Class MenuPrincipal
         lblUsuario.Text = "Usuario: " & VariablesGlobales.UsuarioLogueado
     End Sub
 
-    ' Formularios que se abren dentro del menú y al salir habilitan MainMenuStrip.
+    ' Formularios que se abren dentro del menú y al salir habilitan MainMenuStrip. MdiParent se
+    ' asigna antes de Show: bajo Mono, asignarlo en Load vuelve a disparar Load.
     Private Sub AbrirEnMenu(ByVal pFormulario As Form)
         Me.MainMenuStrip.Enabled = False
-        pFormulario.MdiParent = Me
+        If pFormulario.MdiParent IsNot Me Then pFormulario.MdiParent = Me
         pFormulario.Show()
     End Sub
 
@@ -61,6 +62,14 @@ Public Class MenuPrincipal
 
     Private Sub BitacoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BitacoraToolStripMenuItem.Click
         AbrirVentana(FormBitacora)
+    End Sub
+
+    Private Sub ServicioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServicioToolStripMenuItem.Click
+        AbrirVentana(FormImpresionServicios)
+    End Sub
+
+    Private Sub PresupuestoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresupuestoToolStripMenuItem.Click
+        AbrirVentana(FormImpresionPresupuestos)
     End Sub
 
     Private Sub IngresoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IngresoToolStripMenuItem.Click
