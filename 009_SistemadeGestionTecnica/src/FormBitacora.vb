@@ -62,6 +62,10 @@ Public Class FormBitacora
     End Sub
 
     Private Sub btnFiltarFechas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFiltarFechas.Click
+        If Not IsDate(TextBox1.Text) Or Not IsDate(TextBox2.Text) Then
+            MsgBox("Por Favor verifique que las fechas Desde y Hasta sean fechas validas (dd/mm/aaaa).", MsgBoxStyle.Critical, "Error de Fecha Incorrecta")
+            Exit Sub
+        End If
         grdBitacora.DataSource = Nothing
         grdBitacora.DataMember = Nothing
         grdBitacora.DataSource = oBitacora.ConsultaEntreFechas(CDate(TextBox1.Text), CDate(TextBox2.Text))
