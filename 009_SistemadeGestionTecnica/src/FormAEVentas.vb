@@ -87,8 +87,8 @@ Public Class FormAEVentas
 
     End Sub
 
-    Private Sub grdAE_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
-        Handles grdAE.CellClick
+    Private Sub grdAE_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) _
+        Handles grdAE.CellMouseClick
 
 
         Dim Consulta As String = "SELECT PN, DESCRIPCION, CANTIDAD, PRECIO, IMPORTE, FECHA, ESTADO, ID FROM AEVentas_DESCRIPCION WHERE AE=@AE GROUP BY PN, DESCRIPCION, CANTIDAD, PRECIO, IMPORTE, FECHA, ESTADO, ID ORDER BY FECHA ASC"
