@@ -286,7 +286,7 @@ Partial Class InformeFrmRep
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(560, 480)
+        Me.ClientSize = New System.Drawing.Size(560, 520)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnGuardar)
         Me.Controls.Add(Me.btnCancelar)
