@@ -21,6 +21,9 @@ Public Class ABMDescuentos
 
     Private Sub btnGuardar_Click(sender As Object, e As System.EventArgs) Handles btnGuardar.Click
 
+        ' Toma lo tecleado en txtMO/txtREP aunque el foco siga en ellos (Mono no lo hace al leer Value).
+        Me.ValidateChildren()
+
         ' txtIdDesc en 0 (cliente sin fila de descuentos) inserta; si no, actualiza esa fila.
         Dim desc As New CapaNegocio.Descuentos()
         desc.mId = CInt(txtIdDesc.Text)

@@ -110,6 +110,8 @@ Public Class ABMRepuestos
 
             Case TipoOperacion.Alta, TipoOperacion.Modificacion, TipoOperacion.Actualizar
 
+                ' Toma lo tecleado en txtPorcentaje aunque el foco siga en él (Mono no lo hace al leer Value).
+                Me.ValidateChildren()
                 Dim expresion As New Regex("^[a-zA-Z0-9\-\.]+$") 'expresión regular para validar código de barra alfanumerico y el punto
                 If expresion.Matches(txtNumeroParte.Text).Count = 0 Then
                     MsgBox("Por Favor verifique que el Numero de Parte ingresado posea solo caracteres Alfanumericos, la seguridad del sistema no permite otro tipo de caracteres", MsgBoxStyle.Critical, "Error de tipo de Datos incorrecto")

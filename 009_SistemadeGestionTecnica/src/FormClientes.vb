@@ -34,7 +34,6 @@ Public Class FormClientes
                 ' Cells(0) and Cells(1) by position, so this column order must be kept.
                 .Item(0).DataPropertyName = "IDCliente"
                 .Item(0).Visible = False
-                .Item(0).Width = 0
 
                 'COLUMNA 1
                 .Add("cRazonSocial", "Razon Social")
