@@ -216,7 +216,7 @@ Public Class ABMEquipos
     Private Sub CiudadesModificar_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Runs whenever this form loses activation, including when it closes, so the list on
         ' EquiposABM is reloaded after each change.
-        EquiposABM.grdEquipos.DataSource = mEquipoABM.MostrarEquipos()
+        EquiposABM.ActualizarGrilla()
     End Sub
     Friend Sub ActualizarGrillaCNEquipos()
 
