@@ -166,7 +166,7 @@ Partial Class ABMRepuestos
         Me.txtPorcentaje.Name = "txtPorcentaje"
         Me.txtPorcentaje.Size = New System.Drawing.Size(120, 23)
         Me.txtPorcentaje.TabIndex = 6
-        Me.txtPorcentaje.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtPorcentaje.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label6
         '
