@@ -49,10 +49,11 @@ Public Class InformePresupuestos
                 ' string, so quotes are doubled as in the delete above.
                 .RecordSelectionFormula = "{OrdenServicio.Numero} = '" & Replace(orden, "'", "''") & "' AND {Reparaciones.IDEstado} = 8 And {ContactoClientes.Apellido}= '" & Replace(Contacto, "'", "''") & "' And {TelefonoClientes.Numero}= '" & Replace(Telefono, "'", "''") & "'"
             End With
-            ' With no matching rows, the viewer gets no source, the window closes and the
-            ' selection form is shown again with a warning.
+            ' With no matching rows, the viewer gets no source, the window closes (once shown;
+            ' closed inside Load, Show fails under Mono) and the selection form is shown
+            ' again with a warning.
             If Reporte.Rows.Count = 0 Then
-                Me.Close()
+                AddHandler Me.Shown, Sub() Me.Close()
                 FormImpresionPresupuestos.Show()
                 MsgBox("La Orden seleccionada no posee equipos presupuestados.", MsgBoxStyle.Exclamation, "Informacion del Sistema")
             Else
@@ -113,7 +114,7 @@ Public Class InformePresupuestos
                 .RecordSelectionFormula = "{OrdenServicio.Numero} = '" & Replace(orden, "'", "''") & "' AND {Reparaciones.IDEstado} = 8 And {ContactoClientes.Apellido}= '" & Replace(Contacto, "'", "''") & "' And {TelefonoClientes.Numero}= '" & Replace(Telefono, "'", "''") & "' And {Reparaciones.Serie}= '" & Replace(Serie, "'", "''") & "'"
             End With
             If Reporte.Rows.Count = 0 Then
-                Me.Close()
+                AddHandler Me.Shown, Sub() Me.Close()
                 FormImpresionPresupuestos.Show()
                 MsgBox("La Orden seleccionada no posee equipos presupuestados.", MsgBoxStyle.Exclamation, "Informacion del Sistema")
             Else

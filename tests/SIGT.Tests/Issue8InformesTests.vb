@@ -1,21 +1,17 @@
-' Issue 8: the reports through the Crystal Reports stand-in (stubs/CrystalDecisions), with the
-' .rpt files that ship with the program and the selection formulas its forms build.
+' Issue 8: the reports opened by the program's own forms, through the Crystal Reports stand-in
+' (stubs/CrystalDecisions) and the .rpt files that ship with the program.
 
-Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Windows.Forms
+Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
 Public Class Issue8Informes
     Public Sub New(bd As BaseDeDatos)
     End Sub
-
-    Private Shared Function Informe(archivo As String, formula As String) As ReportDocument
-        Dim r As New ReportDocument
-        r.Load(Path.Combine(BaseDeDatos.RaizDelRepositorio(), "009_SistemadeGestionTecnica", "src", archivo))
-        r.RecordSelectionFormula = formula
-        Return r
-    End Function
 
     ''' <summary>An order 'numero' of client 'id' (contact Gómez, phone 4444) with one device per IDEstado.</summary>
     Private Shared Sub Orden(id As Integer, numero As String, ParamArray estados As Integer())
@@ -29,52 +25,63 @@ Public Class Issue8Informes
         Next
     End Sub
 
+    ''' <summary>The report a viewer form shows (its only control is the viewer).</summary>
+    Private Shared Function Informe(f As Form) As ReportDocument
+        Return CType(CType(f.Controls(0), CrystalReportViewer).ReportSource, ReportDocument)
+    End Function
+
     <Fact>
-    Public Sub PresupuestoSeleccionaLosEquiposPresupuestadosDeLaOrden()
+    Public Sub PresupuestoMuestraLosEquiposPresupuestadosOAvisa()
         Orden(801, "8801", 8, 8, 5)
         Orden(802, "8802", 5)
-        ' The formula InformePresupuestos.vb builds, for the whole order and for one serial.
-        Dim formula = "{OrdenServicio.Numero} = '8801' AND {Reparaciones.IDEstado} = 8 And {ContactoClientes.Apellido}= 'gómez' And {TelefonoClientes.Numero}= '4444'"
-        Dim r = Informe("ReportePresupuesto.rpt", formula)
-        Assert.Equal(2, r.Rows.Count)
-        r.RecordSelectionFormula = formula & " And {Reparaciones.Serie}= 'S801-1'"
-        Assert.Equal(1, r.Rows.Count)
-        ' An order with no quoted device has no rows: InformePresupuestos then warns.
-        Assert.Equal(0, Informe("ReportePresupuesto.rpt", formula.Replace("8801", "8802")).Rows.Count)
+        VariablesGlobales.Tecnico = "Pérez"
+        Dim f As New InformePresupuestos With {.orden = "8801", .Contacto = "Gómez", .Telefono = "4444", .Completa = True, .TotalDolares = True}
+        f.Show()
+        Dim texto = String.Join(vbLf, Informe(f).Lineas())
+        Assert.Equal(2, Informe(f).Rows.Count)
+        f.Close()
+        Assert.Contains("S801-1", texto)
+        Assert.Contains("Pérez", texto)
+        Assert.Matches("Total U\$S: +2,00", texto)
+        Assert.DoesNotContain("Total $:", texto)
+        ' An order with no quoted device gets the code's own warning.
+        Dim d = Dialogos.Responder(Sub() Call New InformePresupuestos With {.orden = "8802", .Contacto = "Gómez", .Telefono = "4444", .Completa = True}.Show())
+        Sistema_de_Gestion_Tecnica.My.MyProject.Forms.FormImpresionPresupuestos.Close()
+        Assert.Contains("La Orden seleccionada no posee equipos presupuestados.", d.Textos)
     End Sub
 
     <Fact>
-    Public Sub InformeDeServicioMuestraLosEquiposMarcadosYSusTextos()
-        Orden(803, "8803", 2, 2, 2)
-        BaseDeDatos.Ejecutar("UPDATE Reparaciones SET DVInforme = 1 WHERE IDReparacion IN (8030, 8031)")
-        Dim r = Informe("ReporteServicios.rpt", "{OrdenServicio.Numero} = '8803' And {Reparaciones.IDEstado} = 2 And {Reparaciones.DVInforme} = 1 And {ContactoClientes.Apellido}= 'Gómez' And {TelefonoClientes.Numero}= '4444'")
-        Assert.Equal(2, r.Rows.Count)
-        ' As InformeServicios does for SinCargo and TotalDolares.
-        CType(r.ReportDefinition.ReportObjects("txtFacturar"), TextObject).Text = ""
-        CType(r.ReportDefinition.ReportObjects("txtGarantia"), TextObject).Text = ""
-        CType(r.ReportDefinition.ReportObjects("txtTecnico"), TextObject).Text = "Pérez"
-        r.ReportDefinition.ReportObjects("SumaTotalPesos1").ObjectFormat.EnableSuppress = True
-        Dim texto = String.Join(vbLf, r.Lineas())
+    Public Sub InformeDeServicioMarcaYMuestraLosEquiposEnDeposito()
+        Orden(803, "8803", 2, 2, 5)
+        Dim f As New FormImpresionServicios
+        f.Show()
+        f.comboOrden.SelectedIndex = f.comboOrden.FindStringExact("8803")
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.comboOrden, {EventArgs.Empty})
+        f.rdSinCargo.Checked = True
+        f.btnImprimir.PerformClick()
+        Dim informeServicios = Sistema_de_Gestion_Tecnica.My.MyProject.Forms.InformeServicios
+        Dim texto = String.Join(vbLf, Informe(informeServicios).Lineas())
+        Assert.Equal(2, Informe(informeServicios).Rows.Count)
+        informeServicios.Close()
+        Assert.Contains("S803-1", texto)
         Assert.Contains("SIN CARGO", texto)
         Assert.DoesNotContain("A FACTURAR", texto)
-        Assert.Contains("Pérez", texto)
-        Assert.Contains("S803-1", texto)
-        Assert.DoesNotContain("S803-2", texto)
-        Assert.Contains((2D).ToString("N2"), texto)
-        Assert.DoesNotContain((2001D).ToString("N2"), texto)
     End Sub
 
     <Fact>
     Public Sub OrdenYEtiquetaMuestranLosEquiposDeLaOrden()
         Orden(804, "8804", 5, 5)
-        Dim ordenIngreso = Informe("OrdenIngreso.rpt", "{OrdenServicio.Numero} = '8804'")
-        CType(ordenIngreso.ReportDefinition.ReportObjects("txtContacto"), TextObject).Text = "Gómez"
-        Dim texto = String.Join(vbLf, ordenIngreso.Lineas())
-        Assert.Equal(2, ordenIngreso.Rows.Count)
+        Dim o As New FrmOrdenIngreso With {.orden = "8804", .Contacto = "Gómez", .Telefono = "4444"}
+        Dim e As New FrmEtiquetaIngreso With {.Numero = "8804", .RazonSocial = "Taller O'Brien 804"}
+        o.Show()
+        e.Show()
+        Dim texto = String.Join(vbLf, Informe(o).Lineas())
+        Dim etiquetas = Informe(e).Lineas().FindAll(Function(l) l.Contains("Taller O'Brien 804"))
+        Assert.Equal(2, Informe(o).Rows.Count)
+        o.Close()
+        e.Close()
         Assert.Contains("Falla 1", texto)
         Assert.Contains("Gómez", texto)
-        Dim etiqueta = Informe("EtiquetaIngreso.rpt", "{OrdenServicio.Numero} = '8804'")
-        CType(etiqueta.ReportDefinition.ReportObjects("txtNumero"), TextObject).Text = "8804"
-        Assert.Equal(2, etiqueta.Lineas().FindAll(Function(l) l.Contains("Orden N°: 8804")).Count)
+        Assert.Equal(2, etiquetas.Count)
     End Sub
 End Class
