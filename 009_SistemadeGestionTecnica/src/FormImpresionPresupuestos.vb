@@ -67,6 +67,8 @@ Public Class FormImpresionPresupuestos
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
 
+        ' A quote still open would not load again on Show: it is closed and a new one is made.
+        InformePresupuestos.Close()
         InformePresupuestos.orden = Me.comboOrden.Text
         InformePresupuestos.Contacto = Me.comboContacto.Text
         InformePresupuestos.Telefono = Me.comboTelefono.Text

@@ -68,6 +68,9 @@ Public Class FormImpresionServicios
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
 
+        ' A report still open would not load again on Show: it is closed and a new one is made.
+        InformeServicios.Close()
+
         ' Flags the order's repairs in deposit, or only the chosen serial, for the report.
         Dim Marcados As Integer
         Dim Sql As String = "UPDATE Reparaciones SET DVInforme = 1 WHERE IDEstado = 2 AND IDOrden IN (SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero)"

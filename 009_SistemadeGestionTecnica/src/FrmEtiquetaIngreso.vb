@@ -21,4 +21,12 @@ Public Class FrmEtiquetaIngreso
         txtRazonSocial.Text = RazonSocial
 
     End Sub
+
+    ''' <summary>
+    ''' Shown again while still open (the next order, or a reprint), it loads the report again.
+    ''' </summary>
+    Public Shadows Sub Show()
+        If Me.Visible Then FrmEtiquetaIngreso_Load(Me, EventArgs.Empty)
+        MyBase.Show()
+    End Sub
 End Class

@@ -24,4 +24,12 @@ Public Class FrmOrdenIngreso
         txtTelefono.Text = Telefono
 
     End Sub
+
+    ''' <summary>
+    ''' Shown again while still open (the next order, or a reprint), it loads the report again.
+    ''' </summary>
+    Public Shadows Sub Show()
+        If Me.Visible Then FrmOrdenIngreso_Load(Me, EventArgs.Empty)
+        MyBase.Show()
+    End Sub
 End Class
