@@ -25,7 +25,7 @@ Public Class Issue5ClientesTests
     Private Shared Function EnLista(ByVal razonSocial As String) As List(Of String)
         Return Formularios.FormClientes.grdClientes.Rows.Cast(Of DataGridViewRow) _
             .Where(Function(r) CStr(r.Cells(1).Value) = razonSocial) _
-            .Select(Function(r) CStr(r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(3).Value)).ToList()
+            .Select(Function(r) Convert.ToString(r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(3).Value)).ToList()
     End Function
 
     ''' <summary>Opens ABMClientes for an operation inside the menu, as FormClientes does.</summary>
@@ -139,7 +139,7 @@ Public Class Issue5ClientesTests
         f.grdTelefonos.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "4444-0000").Selected = True
         f.btnEliminarTelefono.PerformClick()
         Hijo(Of TelefonosABM)().btnGuardar.PerformClick()
-        Assert.Equal({"Celular|11-5555-1234"}, f.grdTelefonos.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value & "|" & r.Cells(2).Value)))
+        Assert.Equal({"Celular|11-5555-1234"}, f.grdTelefonos.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(1).Value & "|" & r.Cells(2).Value)))
         f.Close()
     End Sub
 

@@ -25,7 +25,7 @@ Public Class Issue6EquiposTests
 
     ''' <summary>Column 'indice' of every row of a grid, as text.</summary>
     Private Shared Function Columna(ByVal grilla As DataGridView, ByVal indice As Integer) As List(Of String)
-        Return grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(indice).Value)).ToList()
+        Return grilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(indice).Value)).ToList()
     End Function
 
     ''' <summary>Shows an ABM form inside the menu, as the list forms do.</summary>
