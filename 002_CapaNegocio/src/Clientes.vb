@@ -274,6 +274,13 @@ Partial Public Class Clientes
 
             Try
 
+                ' Its discount row goes too; left behind, the next client (same MAX + 1 id) took it.
+                Using cmd As New SqlClient.SqlCommand("DELETE FROM DescuentoCliente WHERE IDCliente = @IDCliente", New SqlClient.SqlConnection(ProveedorDeDatos.Conexion.StrConnection))
+                    cmd.Parameters.AddWithValue("@IDCliente", mId)
+                    cmd.Connection.Open()
+                    cmd.ExecuteNonQuery()
+                    cmd.Connection.Close()
+                End Using
                 ProveedorDeDatos.Conexion.ExecuteNonQuery("DELETE FROM Clientes WHERE IDCliente = " & mId)
 
             Catch ex As Exception

@@ -78,6 +78,7 @@ Public Class Issue5ClientesTests
         Assert.Equal({"El cliente ha sido eliminado del Sistema.!!!"}, d.Textos)
         Assert.Empty(EnLista("Taller Issue5 SRL"))
         Assert.Equal(0, CInt(Filas("SELECT COUNT(*) FROM Clientes WHERE IDCliente = " & id)(0)(0)))
+        Assert.Equal(0, CInt(Filas("SELECT COUNT(*) FROM DescuentoCliente WHERE IDCliente = " & id)(0)(0)))
     End Sub
 
     <Fact>
