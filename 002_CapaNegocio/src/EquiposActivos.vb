@@ -309,11 +309,13 @@ Partial Public Class EquiposActivos
 
     Public Overridable Sub CargarReparaciones()
         If mId > 0 Then
-            ' The list SQL for one repair, whatever its state.
-            Dim ds As DataSet = CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteDataset(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, "E.Estado<>'S' AND E.Estado<>'U'", "RE.IDReparacion = " & mId))
+            ' The list SQL for one repair, whatever its state, plus its technician's id, which
+            ' GuardarReparacion writes back.
+            Dim ds As DataSet = CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteDataset(Replace(Replace(CapaAccesoDatos.ABMReparaciones.StringMostrarRepraciones, "E.Estado<>'S' AND E.Estado<>'U'", "RE.IDReparacion = " & mId), "U.Nombre,", "U.Nombre, RE.IDUsuario,"))
             If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
                 MostrarEquipo(ds.Tables(0).Rows(0))
                 mFechaInforme = mEgreso
+                mIDUsuario = ds.Tables(0).Rows(0)("IDUsuario")
             Else
                 Throw New ApplicationException("Fallo al cargar la Reparacion")
             End If
