@@ -18,9 +18,9 @@ Public Class ABMEquipos
         Try
 
             mCon = New SqlConnection(StrConnection)
-            ' pTabla goes straight into the FROM clause, so it must name a table with an IDEquipo
-            ' column.
-            cmd = New SqlCommand("SELECT MAX(IDEquipo) FROM " & pTabla, mCon)
+            ' pTabla goes straight into the FROM clause; its id column is IDEquipoCN for EquiposCN
+            ' and IDEquipo for Equipos.
+            cmd = New SqlCommand("SELECT MAX(" & If(pTabla = "EquiposCN", "IDEquipoCN", "IDEquipo") & ") FROM " & pTabla, mCon)
             If mCon.State <> ConnectionState.Open Then
                 mCon.ConnectionString = StrConnection
                 mCon.Open()

@@ -75,6 +75,24 @@ Public Class Issue6EquiposTests
     End Sub
 
     <Fact>
+    Public Sub CodigoCNNuevoTrasReiniciarTomaElIdSiguienteAlMayorCodigo()
+        ' A model with more codes than there are models, then the counter afresh, as after a restart.
+        BaseDeDatos.Ejecutar("INSERT INTO Equipos (IDEquipo, Modelo, Descripcion, IDEstado) VALUES (9601, 'I6-CK3R', 'Colector', 1)")
+        BaseDeDatos.Ejecutar("INSERT INTO EquiposCN (IDEquipoCN, IDEquipo, Codigo) VALUES (9601, 9601, 'CK3R-A'), (9602, 9601, 'CK3R-B')")
+        GetType(CNEquipo).GetField("ProximoId", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, 0)
+        Formularios.MenuPrincipal.Show()
+        Abrir(Formularios.EquiposABM)
+        Dim f = Abrir(New ABMEquipos With {.Operacion = ABMEquipos.TipoOperacion.Modificacion, .EquipoAEditar = New Equipos(9601)})
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txtCN, {EventArgs.Empty})
+        f.txtCN.Text = "CK3R-C"
+        Dim d = Dialogos.Responder(Sub() f.btnAgregar.PerformClick())
+        Assert.Equal({"El codigo 'CK3R-C' ha sido ingresado correctamente "}, d.Textos)
+        Assert.Equal({"CK3R-A", "CK3R-B", "CK3R-C"}, Columna(f.grdCN, 2).OrderBy(Function(c) c))
+        Assert.Equal(1, CInt(Filas("SELECT COUNT(*) FROM EquiposCN WHERE IDEquipo = 9601 AND Codigo = 'CK3R-C'")(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub RepuestoSeDaDeAltaActualizaModificaYElimina()
         ' Repuestos.Guardar reads C:\FOTOS REPUESTOS_2011\default.jpg for every new part; under
         ' MONO_IOMAP=all that is this folder below the working directory (run.sh puts it there too).
