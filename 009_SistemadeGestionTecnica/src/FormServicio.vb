@@ -479,10 +479,11 @@ Public Class FormServicio
 
         grdRepUsados.AllowUserToAddRows = False
         Try
-            ' contador was already incremented, so contador - 2 is the index of the row just
-            ' added. For the first part, contador goes from 1 to 2 and the index is 0.
-            TxtTotalRep.Text = TxtTotalRep.Text + CDbl(grdRepUsados.Rows(contador - 2).Cells(3).Value)
-            TxtTotalRep2.Text = TxtTotalRep.Text * DolarActual
+            ' The parts total is rebuilt from every row's price in column 3, as the Enter path does.
+            For i As Integer = 0 To grdRepUsados.Rows.Count - 1
+                TxtTotalRep.Value = TxtTotalRep.Value + CDbl(grdRepUsados.Rows(i).Cells(3).Value)
+            Next
+            TxtTotalRep2.Value = TxtTotalRep.Value * DolarActual
             txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
             txtDolares.Value = TxtTotalMO2.Value + TxtTotalRep.Value
         Catch ex As Exception
@@ -652,8 +653,8 @@ Public Class FormServicio
             ' The task text gets the P/N followed by the discounted dollar price.
             txtTareaRealizada.Text = txtTareaRealizada.Text + "(P/N " + grdRepuestos.SelectedRows.Item(0).Cells(1).Value + ")" + " (Precio U$S " + montoFinal + ")"
 
-            TxtTotalRep.Text = TxtTotalRep.Text + montoFinal2
-            TxtTotalRep2.Text = TxtTotalRep.Text * DolarActual
+            TxtTotalRep.Value = TxtTotalRep.Value + montoFinal2
+            TxtTotalRep2.Value = TxtTotalRep.Value * DolarActual
 
 
             If grdRepuestos.SelectedRows.Item(0).Cells(3).Value = "0" Then
@@ -692,8 +693,8 @@ Public Class FormServicio
 
                 grdRepUsados.AllowUserToAddRows = False
                 Try
-                    TxtTotalRep.Text = TxtTotalRep.Text + CDbl(grdRepUsados.Rows(i).Cells(3).Value)
-                    TxtTotalRep2.Text = TxtTotalRep.Text * DolarActual
+                    TxtTotalRep.Value = TxtTotalRep.Value + CDbl(grdRepUsados.Rows(i).Cells(3).Value)
+                    TxtTotalRep2.Value = TxtTotalRep.Value * DolarActual
                     txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
                     txtDolares.Value = TxtTotalMO2.Value + TxtTotalRep.Value
                 Catch ex As Exception
@@ -773,7 +774,7 @@ Public Class FormServicio
     ''' dollars × DolarActual, e.g. 50 U$S at 18 is 900 $.
     ''' </summary>
     Private Sub TxtTotalMO_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtTotalMO.ValueChanged
-        TxtTotalMO2.Text = TxtTotalMO.Text / DolarActual
+        TxtTotalMO2.Value = TxtTotalMO.Value / DolarActual
         ' Assigning Value beyond Maximum throws ArgumentOutOfRangeException. The limit is 100000
         ' for txtPesos and TxtTotalRep2 and 10000 for TxtTotalMO and the dollar fields.
         txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
@@ -781,19 +782,19 @@ Public Class FormServicio
     End Sub
 
     Private Sub TxtTotalRep2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtTotalRep2.ValueChanged
-        TxtTotalRep.Text = TxtTotalRep2.Text / DolarActual
+        TxtTotalRep.Value = TxtTotalRep2.Value / DolarActual
         txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
         txtDolares.Value = TxtTotalMO2.Value + TxtTotalRep.Value
     End Sub
 
     Private Sub TxtTotalMO2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtTotalMO2.ValueChanged
-        TxtTotalMO.Text = TxtTotalMO2.Text * DolarActual
+        TxtTotalMO.Value = TxtTotalMO2.Value * DolarActual
         txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
         txtDolares.Value = TxtTotalMO2.Value + TxtTotalRep.Value
     End Sub
 
     Private Sub TxtTotalRep_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtTotalRep.ValueChanged
-        TxtTotalRep2.Text = TxtTotalRep.Text * DolarActual
+        TxtTotalRep2.Value = TxtTotalRep.Value * DolarActual
         txtPesos.Value = TxtTotalMO.Value + TxtTotalRep2.Value
         txtDolares.Value = TxtTotalMO2.Value + TxtTotalRep.Value
     End Sub

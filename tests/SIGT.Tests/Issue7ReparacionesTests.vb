@@ -197,6 +197,42 @@ Public Class Issue7ReparacionesTests
     End Sub
 
     <Fact>
+    Public Sub ReparacionDirectaConVariosRepuestosGuardaLaSumaDeSusPrecios()
+        Cliente(760, "I7 Directa SA")
+        For Each r In {New With {.Id = 761, .Stock = 0, .Venta = 40}, New With {.Id = 762, .Stock = 3, .Venta = 60}, New With {.Id = 763, .Stock = 3, .Venta = 20}}
+            BaseDeDatos.Ejecutar("INSERT INTO Repuestos (IDRepuesto, NroParte, Descripcion, IDEstado, IDEquipo, Stock) VALUES (" & r.Id & ", 'I7P" & r.Id & "', 'Parte', 1, 760, " & r.Stock & ")")
+            BaseDeDatos.Ejecutar("INSERT INTO PrecioRepuesto (IDPrecio, IDRepuesto, IDEquipo, Costo, Venta, Fecha, Multi) VALUES (" & r.Id & ", " & r.Id & ", 760, '1', '" & r.Venta & "', '01/01/2014', '')")
+            BaseDeDatos.Ejecutar("INSERT INTO EquRep (IDRepuesto, IDEquipo) VALUES (" & r.Id & ", 760)")
+        Next
+        Orden(760, "7600", "", 5)
+        Dim f = Reparaciones()
+        Try
+            Dim dolar = CDbl(Formularios.MenuPrincipal.txtDolar.Text)
+            Evento(f.grdReparaciones, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(f.grdReparaciones, 1, "I7S7600")))
+            Dim s = Formularios.FormServicio
+            s.rdReparacion.Checked = True
+            Evento(s.grdTareas, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdTareas, 1, "Mano de Obra (3 horas)")))
+            ' The part without stock by Enter, the other two by double-click; each less the client's 5 %.
+            Elegir(s.grdRepuestos, 1, "I7P761")
+            Dialogos.Responder(Sub() Evento(s.grdRepuestos, "OnKeyPress", New KeyPressEventArgs(ChrW(13))))
+            Evento(s.grdRepuestos, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdRepuestos, 1, "I7P762")))
+            Evento(s.grdRepuestos, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdRepuestos, 1, "I7P763")))
+            Dialogos.Responder(Sub() s.btnGuardar.PerformClick())
+
+            Dim manoObra = CDbl(New ManoObra().VerManoObra().Tables(0).Rows(0)(0)) * 3 * dolar * 0.9
+            Dim fila = Filas("SELECT IDEstado, ManoObra, Repuestos, TotalPesos, TotalDolares FROM Reparaciones WHERE IDReparacion=7601")(0)
+            Assert.Equal(6, CInt(fila(0)))
+            Assert.Equal(manoObra, CDbl(fila(1)), 2)
+            Assert.Equal(114, CDbl(fila(2)), 2)
+            Assert.Equal(manoObra + 114 * dolar, CDbl(fila(3)), 2)
+            Assert.Equal(manoObra / dolar + 114, CDbl(fila(4)), 2)
+            Assert.Equal(3, Filas("SELECT PrecioVenta FROM RepuestosUtilizados WHERE Serie='I7S7600'").Count)
+        Finally
+            CerrarReparaciones()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ObservacionInternaSeGuardaYLaReparacionQuedaVista()
         Cliente(740, "I7 Nota SA")
         Orden(740, "7400", "", 5)
