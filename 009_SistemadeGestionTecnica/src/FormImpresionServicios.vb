@@ -3,9 +3,9 @@ Imports CapaAccesoDatos
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Picks the order, contact, phone, device and options of a service report, flags the chosen
-''' repairs in deposit with DVInforme = 1 and opens InformeServicios, which selects the flagged
-''' repairs and clears the flags again on Deactivate.
+''' Picks the order, contact, phone, device and options of a service report, clears the flags of
+''' earlier reports, flags the chosen repairs in deposit with DVInforme = 1 and opens
+''' InformeServicios, which selects the flagged repairs.
 ''' </summary>
 Public Class FormImpresionServicios
 
@@ -71,7 +71,9 @@ Public Class FormImpresionServicios
         ' A report still open would not load again on Show: it is closed and a new one is made.
         InformeServicios.Close()
 
-        ' Flags the order's repairs in deposit, or only the chosen serial, for the report.
+        ' Flags left by an earlier report are cleared, then the order's repairs in deposit, or only
+        ' the chosen serial, are flagged for the report.
+        ProveedorDeDatos.Conexion.ExecuteNonQuery("UPDATE Reparaciones SET DVInforme = 0 WHERE DVInforme = 1")
         Dim Marcados As Integer
         Dim Sql As String = "UPDATE Reparaciones SET DVInforme = 1 WHERE IDEstado = 2 AND IDOrden IN (SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero)"
         If Me.rdUnEquipo.Checked Then Sql = Sql & " AND Serie = @Serie"

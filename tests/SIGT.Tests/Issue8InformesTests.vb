@@ -53,19 +53,28 @@ Public Class Issue8Informes
     <Fact>
     Public Sub InformeDeServicioMarcaYMuestraLosEquiposEnDeposito()
         Orden(803, "8803", 2, 2, 5)
-        Dim f As New FormImpresionServicios
-        f.Show()
-        f.comboOrden.SelectedIndex = f.comboOrden.FindStringExact("8803")
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.comboOrden, {EventArgs.Empty})
-        f.rdSinCargo.Checked = True
-        f.btnImprimir.PerformClick()
-        Dim informeServicios = Sistema_de_Gestion_Tecnica.My.MyProject.Forms.InformeServicios
-        Dim texto = String.Join(vbLf, Informe(informeServicios).Lineas())
-        Assert.Equal(2, Informe(informeServicios).Rows.Count)
-        informeServicios.Close()
-        Assert.Contains("S803-1", texto)
-        Assert.Contains("SIN CARGO", texto)
-        Assert.DoesNotContain("A FACTURAR", texto)
+        Dim texto As String = Nothing
+        ' The whole order without charge, then one device under warranty: the second report lists
+        ' that device alone, not the ones flagged for the first.
+        For Each serie In {Nothing, "S803-0"}
+            Dim f As New FormImpresionServicios
+            f.Show()
+            f.comboOrden.SelectedIndex = f.comboOrden.FindStringExact("8803")
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.comboOrden, {EventArgs.Empty})
+            f.rdUnEquipo.Checked = serie IsNot Nothing
+            f.comboSerie.SelectedIndex = f.comboSerie.FindStringExact(If(serie, ""))
+            f.rdSinCargo.Checked = serie Is Nothing
+            f.rdGarantia.Checked = serie IsNot Nothing
+            f.btnImprimir.PerformClick()
+            Dim informeServicios = Sistema_de_Gestion_Tecnica.My.MyProject.Forms.InformeServicios
+            texto = String.Join(vbLf, Informe(informeServicios).Lineas())
+            Assert.Equal(If(serie Is Nothing, 2, 1), Informe(informeServicios).Rows.Count)
+            informeServicios.Close()
+            Assert.Contains("S803-0", texto)
+            Assert.Contains(If(serie Is Nothing, "SIN CARGO", "EN GARANTÍA"), texto)
+            Assert.DoesNotContain("A FACTURAR", texto)
+        Next
+        Assert.DoesNotContain("S803-1", texto)
     End Sub
 
     <Fact>
