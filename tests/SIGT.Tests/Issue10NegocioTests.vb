@@ -79,6 +79,9 @@ Public Class Issue10NegocioTests
         Dim lista As List(Of Usuarios) = Nothing
         d.Textos.AddRange(Dialogos.Responder(Sub() lista = New Usuarios().Listar()).Textos)
         Assert.Equal("Rosario", lista.Single(Function(x) x.Usuario = "carla10").Localidad)
+        ' Saved active: in the program's user lists (Bitacora, Reparaciones, Patentes y Roles).
+        Assert.Contains("carla10", New Usuarios().MostrarUsuarios().Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Usuario"))))
+        Assert.Contains("carla10", New Usuarios().TraerFamiliasdeUsuario().Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Usuario"))))
 
         d.Textos.AddRange(Dialogos.Responder(Sub() u.Eliminar()).Textos)
         Assert.Empty(d.Textos)

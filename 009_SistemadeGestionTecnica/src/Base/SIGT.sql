@@ -10,6 +10,8 @@
 -- Estado, Cargo, Idioma, Familia y Patente son del esquema anterior, que ABMusuarios y
 -- ABMFamiliaPatentes siguen usando; ABMusuarios.Guardar inserta sin ningun id, por eso
 -- Id_Usuario es IDENTITY y lleva la PRIMARY KEY, e IDUsuario admite NULL.
+-- Un usuario nuevo queda activo (IDEstado 3, ACTIVO, y Estado '1'), como lo piden las listas de
+-- usuarios (StringSQLUsuarios, StringSQLUsuariosFamilia).
 CREATE TABLE Usuarios (
     Id_Usuario int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     IDUsuario int NULL,
@@ -18,11 +20,11 @@ CREATE TABLE Usuarios (
     Email nvarchar(50) NULL,
     Usuario nvarchar(50) NULL,
     Clave nvarchar(50) NULL,
-    IDEstado int NULL,
+    IDEstado int NULL DEFAULT 3,
     IDCargo int NULL,
     IDFamilia int NULL,
     DVH int NOT NULL DEFAULT 0,
-    Estado nvarchar(10) NULL,
+    Estado nvarchar(10) NULL DEFAULT '1',
     Cargo nvarchar(50) NULL,
     Idioma nvarchar(50) NULL,
     Familia nvarchar(50) NULL,
