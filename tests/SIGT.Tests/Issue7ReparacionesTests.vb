@@ -59,6 +59,13 @@ Public Class Issue7ReparacionesTests
         BaseDeDatos.Ejecutar("INSERT INTO EquiposCN (IDEquipoCN, IDEquipo, Codigo) VALUES (" & id & ", " & id & ", 'CN" & id & "')")
     End Sub
 
+    ''' <summary>Spare part I7P'id' of model 'equipo' with its stock and list price in U$S.</summary>
+    Private Shared Sub Repuesto(ByVal id As Integer, ByVal equipo As Integer, ByVal stock As Integer, ByVal venta As Integer)
+        BaseDeDatos.Ejecutar("INSERT INTO Repuestos (IDRepuesto, NroParte, Descripcion, IDEstado, IDEquipo, Stock) VALUES (" & id & ", 'I7P" & id & "', 'Parte', 1, " & equipo & ", " & stock & ")")
+        BaseDeDatos.Ejecutar("INSERT INTO PrecioRepuesto (IDPrecio, IDRepuesto, IDEquipo, Costo, Venta, Fecha, Multi) VALUES (" & id & ", " & id & ", " & equipo & ", '1', '" & venta & "', '01/01/2014', '')")
+        BaseDeDatos.Ejecutar("INSERT INTO EquRep (IDRepuesto, IDEquipo) VALUES (" & id & ", " & equipo & ")")
+    End Sub
+
     Private Shared Sub Orden(ByVal id As Integer, ByVal numero As String, ByVal fecha As String, ParamArray estados As Integer())
         BaseDeDatos.Ejecutar("INSERT INTO OrdenServicio (IDOrden, Numero, FechaIngreso, Estado, IDCliente) VALUES (" & id & ", '" & numero & "', '01/03/2024', 'A', " & id & ")")
         For i = 0 To estados.Length - 1
@@ -151,9 +158,7 @@ Public Class Issue7ReparacionesTests
     <Fact>
     Public Sub PresupuestoConTareaYRepuestoSinStockYLuegoAprobado()
         Cliente(730, "I7 Servicio SA")
-        BaseDeDatos.Ejecutar("INSERT INTO Repuestos (IDRepuesto, NroParte, Descripcion, IDEstado, IDEquipo, Stock) VALUES (730, 'I7P730', 'Teclado', 1, 730, 0)")
-        BaseDeDatos.Ejecutar("INSERT INTO PrecioRepuesto (IDPrecio, IDRepuesto, IDEquipo, Costo, Venta, Fecha, Multi) VALUES (730, 730, 730, '20', '40', '01/01/2014', '')")
-        BaseDeDatos.Ejecutar("INSERT INTO EquRep (IDRepuesto, IDEquipo) VALUES (730, 730)")
+        Repuesto(730, 730, 0, 40)
         Orden(730, "7300", "", 5)
         Dim f = Reparaciones()
         Try
@@ -199,11 +204,9 @@ Public Class Issue7ReparacionesTests
     <Fact>
     Public Sub ReparacionDirectaConVariosRepuestosGuardaLaSumaDeSusPrecios()
         Cliente(760, "I7 Directa SA")
-        For Each r In {New With {.Id = 761, .Stock = 0, .Venta = 40}, New With {.Id = 762, .Stock = 3, .Venta = 60}, New With {.Id = 763, .Stock = 3, .Venta = 20}}
-            BaseDeDatos.Ejecutar("INSERT INTO Repuestos (IDRepuesto, NroParte, Descripcion, IDEstado, IDEquipo, Stock) VALUES (" & r.Id & ", 'I7P" & r.Id & "', 'Parte', 1, 760, " & r.Stock & ")")
-            BaseDeDatos.Ejecutar("INSERT INTO PrecioRepuesto (IDPrecio, IDRepuesto, IDEquipo, Costo, Venta, Fecha, Multi) VALUES (" & r.Id & ", " & r.Id & ", 760, '1', '" & r.Venta & "', '01/01/2014', '')")
-            BaseDeDatos.Ejecutar("INSERT INTO EquRep (IDRepuesto, IDEquipo) VALUES (" & r.Id & ", 760)")
-        Next
+        Repuesto(761, 760, 0, 40)
+        Repuesto(762, 760, 3, 60)
+        Repuesto(763, 760, 3, 20)
         Orden(760, "7600", "", 5)
         Dim f = Reparaciones()
         Try
