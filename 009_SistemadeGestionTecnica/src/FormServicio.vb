@@ -671,9 +671,10 @@ Public Class FormServicio
                     Throw New ApplicationException("Fallo al insertar o modificar un repuestos en la Solicitud de Repuestos ", ex)
                 End Try
 
-                grdRepUsados.Rows.Add(contador, grdRepuestos.SelectedRows.Item(0).Cells(1).Value, grdRepuestos.SelectedRows.Item(0).Cells(2).Value, montoFinal)
-                contador = contador + 1
             End If
+
+            grdRepUsados.Rows.Add(contador, grdRepuestos.SelectedRows.Item(0).Cells(1).Value, grdRepuestos.SelectedRows.Item(0).Cells(2).Value, montoFinal)
+            contador = contador + 1
 
             'Se recalculan los totales con los repuestos de la grilla
             Dim i, contador_filas As Integer

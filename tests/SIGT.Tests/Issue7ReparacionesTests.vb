@@ -215,10 +215,11 @@ Public Class Issue7ReparacionesTests
             Dim s = Formularios.FormServicio
             s.rdReparacion.Checked = True
             Evento(s.grdTareas, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdTareas, 1, "Mano de Obra (3 horas)")))
-            ' The part without stock by Enter, the other two by double-click; each less the client's 5 %.
+            ' The part without stock and one with stock by Enter, the third by double-click; each less the client's 5 %.
             Elegir(s.grdRepuestos, 1, "I7P761")
             Dialogos.Responder(Sub() Evento(s.grdRepuestos, "OnKeyPress", New KeyPressEventArgs(ChrW(13))))
-            Evento(s.grdRepuestos, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdRepuestos, 1, "I7P762")))
+            Elegir(s.grdRepuestos, 1, "I7P762")
+            Evento(s.grdRepuestos, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
             Evento(s.grdRepuestos, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdRepuestos, 1, "I7P763")))
             Dialogos.Responder(Sub() s.btnGuardar.PerformClick())
 
