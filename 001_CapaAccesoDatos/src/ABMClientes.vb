@@ -58,7 +58,7 @@ Public Class ABMClientes
             Return dato
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
