@@ -40,6 +40,7 @@ Public Class ABMFamiliaPatentes
             mCon.ConnectionString = StrConnection
             mCon.Open()
         End If
+        Try
         Dim sql As New StringBuilder
         sql.Append("select COUNT(*) from USUARIOS ")
         sql.Append("WHERE Usuario = @usuario")
@@ -59,6 +60,9 @@ Public Class ABMFamiliaPatentes
 
         End If
         Return True
+        Finally
+            mCon.Close()
+        End Try
     End Function
 
     Public Shared Function AsignarFamilia(ByVal Familia As String, ByVal IdUsuario As Integer) As Boolean
@@ -66,6 +70,7 @@ Public Class ABMFamiliaPatentes
             mCon.ConnectionString = StrConnection
             mCon.Open()
         End If
+        Try
 
         Dim SqlComandoEdicion As New SqlCommand
         SqlComandoEdicion.CommandType = CommandType.Text
@@ -76,13 +81,16 @@ Public Class ABMFamiliaPatentes
         SqlComandoEdicion.Connection = mCon
 
 
-        ' The message appears only when a row matched IdUsuario. The function assigns no result,
-        ' so it returns False whether or not a row changed.
+        ' The message appears only when a row matched IdUsuario, and only then does the function
+        ' return True.
         If SqlComandoEdicion.ExecuteNonQuery > 0 Then
+            AsignarFamilia = True
 
             MessageBox.Show("Las asignacion de la Familia se ha realizado con exito.", "Informacion del Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-        mCon.Close()
+        Finally
+            mCon.Close()
+        End Try
 
     End Function
 #End Region
