@@ -34,8 +34,8 @@ Public Class ABMMercaderia
 
             MsgBox(ex.Message + "  METODO: ObtenerId, CLASE: ADOSQLServer")
 
-            ' Failure returns zero, same as an empty table.
-            Return 0
+            ' Failure is passed on to the caller.
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
