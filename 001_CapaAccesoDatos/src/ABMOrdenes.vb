@@ -36,7 +36,7 @@ Public Class ABMOrdenes
             Return dato
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
