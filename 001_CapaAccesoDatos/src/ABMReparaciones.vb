@@ -47,7 +47,7 @@ Public Class ABMReparaciones
             Return dato
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
