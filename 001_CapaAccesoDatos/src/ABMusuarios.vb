@@ -22,6 +22,7 @@ Public Class ABMusuarios
             mCon.Open()
             Return True
         End If
+        Return True
     End Function
 
     Public Shared Function VerificarExistencia(ByVal Usuario As String) As Boolean
@@ -63,7 +64,8 @@ Public Class ABMusuarios
         cmd.Parameters.AddWithValue("@Usuario", If(Usuario, ""))
         cmd.Parameters.AddWithValue("@Clave", If(Clave, ""))
         cmd.Connection = mCon
-        If cmd.ExecuteNonQuery() > 0 Then
+        Guardar = cmd.ExecuteNonQuery() > 0
+        If Guardar Then
             MessageBox.Show("El Usuario ha sido agregado con exito en la base de datos", "Informacion del Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         mCon.Close()
@@ -86,7 +88,8 @@ Public Class ABMusuarios
         cmd.Parameters.AddWithValue("@Clave", If(Clave, ""))
         cmd.Parameters.AddWithValue("@IdUsuario", IdUsuario)
         cmd.Connection = mCon
-        If cmd.ExecuteNonQuery() > 0 Then
+        Modificar = cmd.ExecuteNonQuery() > 0
+        If Modificar Then
             MessageBox.Show("Las Modificaciones al Usuario han sido realizadas con exito en la base de datos", "Informacion del Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         mCon.Close()
@@ -104,7 +107,8 @@ Public Class ABMusuarios
         cmd.Parameters.AddWithValue("@Estado", If(Estado, ""))
         cmd.Parameters.AddWithValue("@IdUsuario", IdUsuario)
         cmd.Connection = mCon
-        If cmd.ExecuteNonQuery() > 0 Then
+        Eliminar = cmd.ExecuteNonQuery() > 0
+        If Eliminar Then
             MessageBox.Show("El Usuario seleccionado ha sido eliminado del Sistema", "Informacion del Sistema", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         mCon.Close()
