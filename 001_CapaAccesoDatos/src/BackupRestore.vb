@@ -18,7 +18,7 @@ Public Class BackupRestore
         End If
 
         Dim cmd = New SqlCommand(SentenciaBackup.ToString(), mCon)
-        cmd.Parameters.Add("@RutaBackup", SqlDbType.NVarChar, 50)
+        cmd.Parameters.Add("@RutaBackup", SqlDbType.NVarChar)
         cmd.Parameters("@RutaBackup").Value = RutaBackup
         Dim nRegs As Integer = cmd.ExecuteNonQuery()
         mCon.Close()
@@ -35,7 +35,7 @@ Public Class BackupRestore
         End If
 
         Dim cmd = New SqlCommand(SentenciaRestore.ToString(), mCon)
-        cmd.Parameters.Add("@RutaRestore", SqlDbType.NVarChar, 50)
+        cmd.Parameters.Add("@RutaRestore", SqlDbType.NVarChar)
         cmd.Parameters("@RutaRestore").Value = RutaRestore
         Dim nRegs As Integer = cmd.ExecuteNonQuery()
         mCon.Close()
