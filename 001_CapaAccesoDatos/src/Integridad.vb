@@ -38,9 +38,12 @@ Public Class Integridad
 
         cmd.Parameters("@equipo").Value = equipo
 
-        Dim count As Integer = cmd.ExecuteScalar()
-
-        mCon.Close()
+        Dim count As Integer
+        Try
+            count = cmd.ExecuteScalar()
+        Finally
+            mCon.Close()
+        End Try
 
         If count = 0 Then
             Return False
@@ -170,7 +173,8 @@ Public Class Integridad
                 Return True
             End If
         Catch ex As Exception
-
+            mCon.Close()
+            Throw
         End Try
     End Function
 
@@ -193,6 +197,7 @@ Public Class Integridad
             mCon.Dispose()
         End If
 
+        Return True
     End Function
 
 
