@@ -121,12 +121,13 @@ Partial Public Class Bitacora
 
             mId = CType(pDr.Item("IDBitacora"), Integer)
             mUsuario = CType(pDr.Item("Usuario"), String)
-            ' Errors on DBNull or missing columns go to a message box and are not rethrown.
+            ' Errors on DBNull or missing columns go to a message box and are then rethrown.
             mFecha = CType(pDr.Item("Fecha"), String)
             mObservacion = CType(pDr.Item("Observacion"), String)
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar la Bitacora", ex)
 
         End Try
 
