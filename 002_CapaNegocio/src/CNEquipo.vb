@@ -83,6 +83,7 @@ Public Class CNEquipo
 
     Public Overridable Sub Guardar()
         Dim SQL As String
+        Dim esNuevo As Boolean = (mIdCN = 0)
 
         ' Zero marks an object not yet stored, and the new id is assigned before the INSERT is
         ' built.
@@ -100,6 +101,7 @@ Public Class CNEquipo
         Try
             ProveedorDeDatos.Conexion.ExecuteNonQuery(SQL)
         Catch ex As Exception
+            If esNuevo Then mIdCN = 0
             Throw New ApplicationException("Fallo al insertar o modificar un CN de Equipo", ex)
 
         End Try
@@ -147,14 +149,17 @@ Public Class CNEquipo
 
     Public Overridable Sub MostrarCN(ByVal pDr As DataRow)
         Try
-            ' Values are converted implicitly. A DBNull or missing column stops here and shows the
-            ' message, and the fields already read keep their new values.
-            mId = pDr.Item("IDEquipo")
-            mIdCN = pDr.Item("IDEquipoCN")
-            mCodigo = pDr.Item("Codigo")
+            ' Values are converted implicitly. A DBNull or missing column stops here and raises an
+            ' error, and no field of the object is changed.
+            Dim lId As Integer = pDr.Item("IDEquipo")
+            Dim lIdCN As Integer = pDr.Item("IDEquipoCN")
+            Dim lCodigo As String = pDr.Item("Codigo")
+            mId = lId
+            mIdCN = lIdCN
+            mCodigo = lCodigo
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar el codigo CN del Equipo", ex)
         End Try
 
     End Sub
