@@ -139,9 +139,11 @@ Public Class Contacto
     Public Overridable Sub GuardarContacto()
 
         Dim lStrSql As String
+        Dim lEsNuevo As Boolean
 
         If mId = 0 Then
-            ' mId keeps the new id even if the insert below fails.
+            ' mId goes back to 0 if the insert below fails.
+            lEsNuevo = True
             mId = ObtenerProximoIdContacto()
             lStrSql = "INSERT INTO ContactoClientes (IDCliente, " & _
                       "IDContacto, Nombre, Apellido, Email, Sector) VALUES (" & _
@@ -161,6 +163,7 @@ Public Class Contacto
 
         Catch ex As Exception
 
+            If lEsNuevo Then mId = 0
             Throw New ApplicationException("Fallo al insertar o modificar el contacto del cliente", ex)
 
         End Try
