@@ -43,9 +43,9 @@ Public Class ABMClientes
         Try
 
             mCon = New SqlConnection(StrConnection)
-            ' pTabla goes straight into the FROM clause, so it must be a table with an IDCliente
-            ' column.
-            cmd = New SqlCommand("SELECT MAX(IDCliente) FROM " & pTabla, mCon)
+            ' pTabla goes straight into the FROM clause; its id column is IDDescuentos for
+            ' DescuentoCliente and IDCliente otherwise.
+            cmd = New SqlCommand("SELECT MAX(" & If(pTabla = "DescuentoCliente", "IDDescuentos", "IDCliente") & ") FROM " & pTabla, mCon)
             If mCon.State <> ConnectionState.Open Then
                 mCon.ConnectionString = StrConnection
                 mCon.Open()

@@ -11,6 +11,7 @@ Public Class Descuentos
     Private mDescMO As String
     Private mDescREP As String
     Private mRazonSocial As String
+    Private Shared mProximoId As Integer = 0
     ''' <summary>
     ''' Client the discount belongs to; written to IDCliente.
     ''' </summary>
@@ -84,6 +85,7 @@ Public Class Descuentos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Public Overridable Sub MostrarDescuentos(ByVal pDr As DataRow)
@@ -95,6 +97,7 @@ Public Class Descuentos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -129,12 +132,13 @@ Public Class Descuentos
     Public Overridable Sub GuardarDescuentos()
 
         Dim lStrSql As String
+        Dim lNuevoId As Integer = mId
 
         If mId = 0 Then
 
-            ' mId keeps the new id even if the insert fails.
-            mId = ObtenerProximoId()
-            lStrSql = "INSERT INTO DescuentoCliente (IDDescuentos, IDCliente, DescMO, DescRep) VALUES (" & mId & ",'" & _
+            ' mId takes the new id only once the insert succeeds.
+            lNuevoId = ObtenerProximoId()
+            lStrSql = "INSERT INTO DescuentoCliente (IDDescuentos, IDCliente, DescMO, DescRep) VALUES (" & lNuevoId & ",'" & _
                        mIdDescCli & "', '" & Replace(mDescMO, "'", "''") & "', '" & Replace(mDescREP, "'", "''") & "')"
 
 
@@ -147,6 +151,7 @@ Public Class Descuentos
         Try
 
             ProveedorDeDatos.Conexion.ExecuteNonQuery(lStrSql)
+            mId = lNuevoId
 
         Catch ex As Exception
 
@@ -162,22 +167,22 @@ Public Class Descuentos
         'Obtiene el próximo Id válido el vez de un Identity para poder conservar el Id secuencial
         Dim lProximoId As Object
 
-        ' DescuentoCliente is read only while the counter shared with Clientes is 0. A nonzero
-        ' value already set by another class is incremented as it is.
-        If Clientes.ProximoId = 0 Then
+        ' DescuentoCliente is read only while this class's own counter is 0. A nonzero
+        ' value is incremented as it is.
+        If mProximoId = 0 Then
 
             lProximoId = ABMClientes.ObtenerId("DescuentoCliente")
             If lProximoId Is DBNull.Value Then ' Identity devuelve DBNull si no hay filas
-                Clientes.ProximoId = 0
+                mProximoId = 0
             Else
-                Clientes.ProximoId = CInt(lProximoId)
+                mProximoId = CInt(lProximoId)
             End If
 
         End If
 
-        Clientes.ProximoId += 1
+        mProximoId += 1
 
-        Return Clientes.ProximoId
+        Return mProximoId
 
     End Function
 

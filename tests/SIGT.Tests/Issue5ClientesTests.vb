@@ -4,6 +4,7 @@
 Imports CapaAccesoDatos.ProveedorDeDatos
 Imports CapaNegocio
 Imports Sistema_de_Gestion_Tecnica
+Imports System.Reflection
 Imports Xunit
 
 <Collection("BaseDeDatos")>
@@ -170,5 +171,21 @@ Public Class Issue5ClientesTests
         f.txtRazonSocial.Text = "Descuentos Issue5 SA"
         Dialogos.Responder(Sub() f.btnGuardar.PerformClick())
         Assert.Equal({"Descuentos Issue5 SA|10|-5"}, EnLista("Descuentos Issue5 SA"))
+
+        ' After a restart, the first discount of a client that has none takes an id above every
+        ' stored discount id, also where a stored row's id is above its client id.
+        Dim n = CInt(Filas("SELECT MAX(IDDescuentos) FROM DescuentoCliente")(0)(0)) + CInt(Filas("SELECT MAX(IDCliente) FROM Clientes")(0)(0)) + 1
+        Conexion.ExecuteNonQuery("INSERT INTO Clientes (IDCliente, RazonSocial, IDEstado) VALUES (" & n & ", 'Viejo Issue5', '1')")
+        Conexion.ExecuteNonQuery("INSERT INTO DescuentoCliente (IDDescuentos, IDCliente, DescMO, DescRep) VALUES (" & n + 1 & ", " & n & ", '0', '0')")
+        Conexion.ExecuteNonQuery("INSERT INTO Clientes (IDCliente, RazonSocial, IDEstado) VALUES (" & n + 1 & ", 'Sin Descuento Issue5', '1')")
+        GetType(Clientes).GetField("ProximoId", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, 0)
+        GetType(Descuentos).GetField("mProximoId", BindingFlags.NonPublic Or BindingFlags.Static)?.SetValue(Nothing, 0)
+        Formularios.FormClientes.ActualizarGrilla()
+        lista.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "Sin Descuento Issue5").Selected = True
+        Formularios.FormClientes.btnDescuentos.PerformClick()
+        desc = Formularios.ABMDescuentos
+        desc.txtMO.Value = 3
+        Dialogos.Responder(Sub() desc.btnGuardar.PerformClick())
+        Assert.Equal({"Sin Descuento Issue5|3|0"}, EnLista("Sin Descuento Issue5"))
     End Sub
 End Class
