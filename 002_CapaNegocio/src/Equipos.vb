@@ -130,8 +130,8 @@ Partial Public Class Equipos
     End Sub
 
     ''' <summary>
-    ''' Tipo is not read here. A DBNull or missing column stops at that field and shows a message,
-    ''' and the values read before it stay.
+    ''' Tipo is not read here. A DBNull or missing column throws an exception,
+    ''' and no field of the object is changed.
     ''' </summary>
     Public Overridable Sub CargarEquipo()
         If mId > 0 Then
@@ -149,12 +149,15 @@ Partial Public Class Equipos
     Public Overridable Sub MostrarEquipo(ByVal pDr As DataRow)
         Try
 
-            mId = pDr.Item("IDEquipo")
-            mEquipo = pDr.Item("Modelo")
-            mDescripcion = pDr.Item("Descripcion")
+            Dim lId As Integer = pDr.Item("IDEquipo")
+            Dim lEquipo As String = pDr.Item("Modelo")
+            Dim lDescripcion As String = pDr.Item("Descripcion")
+            mId = lId
+            mEquipo = lEquipo
+            mDescripcion = lDescripcion
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar el Equipo", ex)
         End Try
     End Sub
 
@@ -165,7 +168,7 @@ Partial Public Class Equipos
         Try
             mEquipo = pDr.Item("Modelo")
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar el modelo del Equipo", ex)
         End Try
     End Sub
 
