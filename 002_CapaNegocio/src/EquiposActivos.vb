@@ -327,7 +327,7 @@ Partial Public Class EquiposActivos
     ''' <summary>
     ''' Columns read without a DBNull check (Numero, Serie, Descripcion, Modelo, FechaIngreso,
     ''' Falla, Observaciones) must not be null. A null or missing column throws, the error is shown
-    ''' in a message box, and fields after that point keep their earlier values.
+    ''' in a message box and passed on to the caller, and fields after that point keep their earlier values.
     ''' </summary>
     Public Overridable Sub MostrarEquipo(pdr As DataRow)
         Try
@@ -401,7 +401,7 @@ Partial Public Class EquiposActivos
 
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            Throw
         End Try
     End Sub
 
@@ -464,6 +464,7 @@ Partial Public Class EquiposActivos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         End Try
     End Sub
@@ -535,6 +536,7 @@ Partial Public Class EquiposActivos
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
 
         End Try
     End Sub
@@ -546,10 +548,11 @@ Partial Public Class EquiposActivos
     ''' </summary>
     Public Overridable Sub Guardar()
         Dim strSQL As String
+        Dim esNuevo As Boolean = (mId = 0)
 
         If mId = 0 Then
             ' The id is taken before the SQL is built so the new row carries it. If the insert
-            ' then fails, mId keeps that id, and a second call issues an UPDATE instead.
+            ' then fails, mId returns to 0, so a second call inserts again.
             mId = ObtenerProximoId()
             ' The insert always records user 1 and leaves ManoObra, Repuestos, TotalPesos and
             ' TotalDolares unset. Dolar is turned into text with the current culture.
@@ -562,6 +565,7 @@ Partial Public Class EquiposActivos
         Try
             CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteNonQuery(strSQL)
         Catch ex As Exception
+            If esNuevo Then mId = 0
             Throw New ApplicationException("Fallo al insertar o modificar una Reparacion", ex)
         End Try
     End Sub
