@@ -12,20 +12,15 @@ Public Class Mercaderia
 
     Public Shared Function ObtenerProximoId() As Integer
 
-        ' Nothing here means 0, so the database is read only while the shared counter is 0, which
-        ' in practice is the first call.
-        If (ProximoId = Nothing) Then
+        ' The database is read on every call, so the counter follows rows stored by other clients.
+        Dim id As Object = ABMMercaderia.ObtenerId("IngresoMercaderia")
 
-            Dim id As Object = ABMMercaderia.ObtenerId("IngresoMercaderia")
+        ' A DBNull result starts numbering at 1, and a stored 41 gives 42.
+        If id Is DBNull.Value Then
+            ProximoId = 0
 
-            ' A DBNull result starts numbering at 1, and a stored 41 gives 42.
-            If id Is DBNull.Value Then
-                ProximoId = 0
-
-            Else
-                ProximoId = CInt(id)
-
-            End If
+        Else
+            ProximoId = CInt(id)
 
         End If
 
