@@ -68,8 +68,9 @@ Public Class Ordenes
     Public Function MostrarOrden() As DataSet
         Adapter = New SqlDataAdapter(ABMOrdenes.StringNumeroOrdenes, Conexion.StrConnection)
         Dim builder As New SqlCommandBuilder(Adapter)
-        ' Shares the dataset and table name with MostrarOrdenes; without a primary key, repeated
-        ' fills append rows.
+        ' Shares the dataset and table name with MostrarOrdenes; rows are cleared before each
+        ' fill.
+        dataset.Clear()
         Adapter.Fill(dataset, ABMOrdenes.StringTabla)
 
         Return dataset
@@ -79,6 +80,7 @@ Public Class Ordenes
     Public Function MostrarOrdenes() As DataSet
         Adapter = New SqlDataAdapter(ABMOrdenes.StringMostrarOrdenes, Conexion.StrConnection)
         Dim builder As New SqlCommandBuilder(Adapter)
+        dataset.Clear()
         Adapter.Fill(dataset, ABMOrdenes.StringTabla)
 
         Return dataset
@@ -174,17 +176,14 @@ Public Class Ordenes
     End Sub
 
     ''' <summary>
-    ''' Shared by all instances: the database is read only while ProximoId is 0, then ids come from
-    ''' the in-memory counter. If ObtenerId returns 41, ids run 42, 43...; DBNull starts at 1.
+    ''' The database is read on every call. If ObtenerId returns 41, the id is 42; DBNull gives 1.
     ''' </summary>
     Private Shared Function ObtenerProximoId() As Integer
-        If (ProximoId = 0) Then
-            Dim obj As Object = CapaAccesoDatos.ABMOrdenes.ObtenerId("OrdenServicio")
-            If obj Is DBNull.Value Then
-                ProximoId = 0
-            Else
-                ProximoId = CType(obj, Integer)
-            End If
+        Dim obj As Object = CapaAccesoDatos.ABMOrdenes.ObtenerId("OrdenServicio")
+        If obj Is DBNull.Value Then
+            ProximoId = 0
+        Else
+            ProximoId = CType(obj, Integer)
         End If
         ProximoId += 1
         Return ProximoId
