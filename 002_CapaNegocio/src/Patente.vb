@@ -10,7 +10,8 @@ Public Class Patente
     Public Function MostrarPatentesFamilia() As DataSet
         Adapter = New SqlClient.SqlDataAdapter(ABMFamiliaPatentes.StringSQLPatentes, ProveedorDeDatos.Conexion.StrConnection)
         Dim MyCommand_building As New SqlClient.SqlCommandBuilder(Adapter)
-        ' The DataSet is not cleared, so rows from earlier calls remain in the same table.
+        ' The table is cleared first, so rows from earlier calls are not repeated.
+        If dataset.Tables.Contains(ABMFamiliaPatentes.StringTablaPatentes) Then dataset.Tables(ABMFamiliaPatentes.StringTablaPatentes).Clear()
         Adapter.Fill(dataset, ABMFamiliaPatentes.StringTablaPatentes)
         Return dataset
     End Function
