@@ -209,11 +209,11 @@ Partial Public Class Persona
             "WHERE IDUsuario = " & mId
 
         End If
-        GuardarTelefonos()
         Try
 
             ProveedorDeDatos.Conexion.ExecuteNonQuery(sql)
             ProveedorDeDatos.Conexion.ExecuteNonQuery(sql2)
+            GuardarTelefonos()
 
         Catch ex As Exception
             Throw New ApplicationException("Fallo al insertar o modificar el Usuario", ex)
@@ -245,7 +245,7 @@ Partial Public Class Persona
             CargarTelefonos()
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar el Usuario", ex)
         End Try
     End Sub
 
@@ -289,6 +289,10 @@ Partial Public Class Persona
 
             Try
                 Telefono.EliminarPorPersona(mId)
+
+                ProveedorDeDatos.Conexion.ExecuteNonQuery( _
+                    "DELETE FROM DireccionUsuarios " & _
+                    "WHERE IDUsuario = " & mId)
 
                 ProveedorDeDatos.Conexion.ExecuteNonQuery( _
                     "DELETE FROM Usuarios " & _
@@ -350,7 +354,7 @@ Partial Public Class Persona
 
         Dim ProximoIdObjeto As Object
 
-        ProximoId = 0
+        Dim ProximoId As Integer = 0
 
         If ProximoId = 0 Then
 
