@@ -142,7 +142,7 @@ Partial Public Class Telefono
 
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw New ApplicationException("Fallo al cargar el teléfono", ex)
         End Try
 
     End Sub
@@ -227,7 +227,7 @@ Partial Public Class Telefono
     Private Shared Function ObtenerProximoIdTelefono() As Integer
 
         Dim ProximoIdObjeto As Object
-        ProximoId = 0
+        Dim ProximoId As Integer = 0
         If ProximoId = 0 Then
 
             ProximoIdObjeto = ABMusuarios.ObtenerIdTelefonos("TelefonoClientes")
