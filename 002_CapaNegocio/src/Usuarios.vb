@@ -63,10 +63,9 @@ Public Class Usuarios
             Me.Adapter = New SqlClient.SqlDataAdapter("SELECT C.IDCargo, C.Descripcion FROM Usuarios as U, Cargo as C " & _
                                                   "WHERE U.IDCargo = C.IDCargo" & _
                                                   " AND U.Usuario LIKE @Usuario", ProveedorDeDatos.Conexion.StrConnection)
-            ' The trailing % matches any user name that begins with mUsuario, so "ana" also finds
-            ' "anabel"; a Nothing name becomes "%" and matches every user. Only the first row is
-            ' used.
-            Me.Adapter.SelectCommand.Parameters.AddWithValue("@Usuario", Me.mUsuario & "%")
+            ' Without a wildcard LIKE matches the whole name, unless the name itself holds % or _;
+            ' Nothing is sent as an empty string. Only the first row is used.
+            Me.Adapter.SelectCommand.Parameters.AddWithValue("@Usuario", If(Me.mUsuario, ""))
             Dim MyCommand_building As New SqlClient.SqlCommandBuilder(Adapter)
 
             ' Clear first so rows from an earlier call do not stay in the shared DataSet.
@@ -120,13 +119,14 @@ Public Class Usuarios
         'que se pasa por parámetro
         Try
             ' Fields are set in order; if a column is missing or null, the ones after it keep
-            ' their old values and the error only reaches a message box.
+            ' their old values and the error is shown in a message box and raised again.
             mId = pDr.Item("IDusuario")
             mUsuario = pDr.Item("Usuario")
             Me.mClave = pDr.Item("Clave")
             MyBase.Cargar(CInt(pDr.Item("IDUsuario")))
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -186,8 +186,11 @@ Public Class Usuarios
         'Esta función es PROVISORIA. Podrían llevarse al loguin
         Me.Adapter = New SqlClient.SqlDataAdapter(ABMusuarios.StringSQLUsuarios, ProveedorDeDatos.Conexion.StrConnection)
         Dim MyCommand_building As New SqlClient.SqlCommandBuilder(Adapter)
-        ' The DataSet is not cleared, so earlier rows remain; TraerFamiliasdeUsuario fills this
+        ' Only this table is cleared before filling; TraerFamiliasdeUsuario fills this
         ' same DataSet under another table name.
+        If dataset.Tables.Contains(ABMusuarios.StringTabla) Then
+            dataset.Tables(ABMusuarios.StringTabla).Clear()
+        End If
         Me.Adapter.Fill(dataset, ABMusuarios.StringTabla)
         Return dataset
     End Function
