@@ -401,7 +401,7 @@ Partial Public Class SIGTDataSet
         Me.Relations.Add(Me.relationFK_Repuestos_Equipos)
         Me.relationFK_SolicitudServicio_Clientes = New Global.System.Data.DataRelation("FK_SolicitudServicio_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.IDClienteColumn}, New Global.System.Data.DataColumn() {Me.tableSolicitudServicio.IDClienteColumn}, false)
         Me.Relations.Add(Me.relationFK_SolicitudServicio_Clientes)
-        Me.relationFK_SolicitudServicio_ContactoClientes = New Global.System.Data.DataRelation("FK_SolicitudServicio_ContactoClientes", New Global.System.Data.DataColumn() {Me.tableContactoClientes.IDClienteColumn, Me.tableContactoClientes.IDContactoColumn}, New Global.System.Data.DataColumn() {Me.tableSolicitudServicio.IDContactoColumn, Me.tableSolicitudServicio.IDClienteColumn}, false)
+        Me.relationFK_SolicitudServicio_ContactoClientes = New Global.System.Data.DataRelation("FK_SolicitudServicio_ContactoClientes", New Global.System.Data.DataColumn() {Me.tableContactoClientes.IDClienteColumn, Me.tableContactoClientes.IDContactoColumn}, New Global.System.Data.DataColumn() {Me.tableSolicitudServicio.IDClienteColumn, Me.tableSolicitudServicio.IDContactoColumn}, false)
         Me.Relations.Add(Me.relationFK_SolicitudServicio_ContactoClientes)
         Me.relationFK_SolicitudServicio_Equipos = New Global.System.Data.DataRelation("FK_SolicitudServicio_Equipos", New Global.System.Data.DataColumn() {Me.tableEquipos.IDEquipoColumn}, New Global.System.Data.DataColumn() {Me.tableSolicitudServicio.IDEquipoColumn}, false)
         Me.Relations.Add(Me.relationFK_SolicitudServicio_Equipos)
