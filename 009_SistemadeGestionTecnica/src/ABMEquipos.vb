@@ -346,7 +346,10 @@ Public Class ABMEquipos
                 ' image is in use.
                 Dim mstream As New System.IO.MemoryStream(myEmployeePhoto)
 
-                picBlob.Image = Image.FromStream(mstream)
+                Try
+                    picBlob.Image = Image.FromStream(mstream)
+                Catch ex As ArgumentException
+                End Try
             End If
         End If
 
@@ -369,15 +372,17 @@ Public Class ABMEquipos
             Try
                 myStream = openFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
-                    Dim conn As New SqlConnection(ProveedorDeDatos.Conexion.StrConnection)
+                    Using conn As New SqlConnection(ProveedorDeDatos.Conexion.StrConnection)
                     Dim cmd As New SqlCommand("UPDATE Equipos SET BLOBData=@BLOBData WHERE IDEquipo=@IDEquipo", conn)
                     cmd.Parameters.AddWithValue("@IDEquipo", txtId.Text)
                     FileName = openFileDialog1.FileName
                     FileStream = New System.IO.FileStream(FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                    Using FileStream
                     ' ReDim takes the upper bound, so a 2048-byte file gives indices 0 to 2047.
                     ReDim myEmployeePhoto(FileStream.Length - 1)
                     FileStream.Read(myEmployeePhoto, 0, myEmployeePhoto.Length)
                     FileStream.Close()
+                    End Using
 
                     ' The parameter size equals the file length, so the whole file is stored.
                     Dim myParm As New SqlParameter("@BLOBData", SqlDbType.VarBinary, myEmployeePhoto.Length, ParameterDirection.Input, False, 0, 0, Nothing, DataRowVersion.Current, myEmployeePhoto)
@@ -385,6 +390,7 @@ Public Class ABMEquipos
                     conn.Open()
                     cmd.ExecuteNonQuery()
                     conn.Close()
+                    End Using
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
