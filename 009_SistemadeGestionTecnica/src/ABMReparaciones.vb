@@ -31,6 +31,9 @@ Public Class ABMReparaciones
     Private oOrden As New Ordenes
     Private oUsuarios As New Usuarios
 
+    'True while Load copies the stored state into ComboBox1
+    Private mCargando As Boolean
+
 #End Region
 
 #Region " 3. Propiedades "
@@ -249,7 +252,9 @@ Public Class ABMReparaciones
                     txtEstado.Text = mRepABM.Estado
                     ' Setting this text raises ComboBox1_SelectedIndexChanged, so txtIDEstado
                     ' follows the loaded state. See that handler for what PENDIENTE does.
+                    mCargando = True
                     ComboBox1.Text = mRepABM.Estado
+                    mCargando = False
                     txtIngreso.Text = mRepABM.FechaIngreso
                     txtEgreso.Text = mRepABM.FechaInforme
                     txtObservacion.Text = mRepABM.Observaciones
@@ -257,9 +262,9 @@ Public Class ABMReparaciones
                     ComboOrden.Text = mRepABM.Numero
                     ComboClientes.Text = mRepABM.Empresa
                     ComboClientes.Enabled = False
-                    ' Needs a selected row in grdEquipos. Its visible cell is overwritten with the
-                    ' stored equipment name so the save path can search by it.
-                    grdEquipos.SelectedRows(0).Cells(1).Value = ComboEquipo.Text
+                    ' The stored equipment name is kept on oequipos so the save path can search
+                    ' by it.
+                    oequipos.Equipo = ComboEquipo.Text
                     ' Technicians are listed by the caption of the third column of the users
                     ' table.
                     ComboTecnico.DataSource = oUsuarios.MostrarUsuarios.Tables(0)
@@ -643,6 +648,7 @@ TipoOperacion.Modificacion
 
             txtEstado.Text = ComboBox1.Text
             txtIDEstado.Text = "5"
+            If mCargando Then Exit Sub
 
 
             Try
