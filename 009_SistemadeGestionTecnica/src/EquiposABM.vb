@@ -55,7 +55,7 @@ Public Class EquiposABM
 
     Private Sub Salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Mensaje de salida del Formulario con Mensaje de Confirmación
-        If MsgBox("¿Esta seguro que desea Salir del Formulario Equipos?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario Equipos?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             ' The form closes only on Yes, and only then is the main menu shown and its menu strip
             ' enabled again.
             Me.Close()
