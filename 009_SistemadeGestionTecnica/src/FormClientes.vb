@@ -238,8 +238,10 @@ Public Class FormClientes
                 ABM.StartPosition = FormStartPosition.CenterScreen
                 ABM.Show()
             Catch ex As InvalidCastException
+                Me.Visible = True
                 MsgBox("Error al establecer el identificador del Cliente seleccionado")
             Catch ex As Exception
+                Me.Visible = True
                 MsgBox("Error al intentar eliminar el Cliente seleccionado")
             End Try
         End If
@@ -264,6 +266,7 @@ Public Class FormClientes
                 ABMC.Show()
 
             Catch ex As InvalidCastException
+                Me.Visible = True
                 MsgBox("Error al establecer el identificador del Cliente seleccionado")
             End Try
         End If
