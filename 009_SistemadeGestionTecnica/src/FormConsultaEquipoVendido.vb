@@ -178,7 +178,8 @@ Public Class FormConsultaEquipoVendido
         Dim Sql As String
         Dim Modelo As String
         Sql = "SELECT M.CODITM, I.DESCRIPCION, COUNT(M.NROSERIE) as CANTIDAD FROM MVSNROSERIEACUM as M, DESPACHOS as D, ITEMS as I WHERE M.DESPACHO=D.DESPACHO AND D.FECHA LIKE ? AND I.CODITM=M.CODITM AND I.CODAGR='CIE' AND I.DESCRIPCION LIKE ? GROUP BY M.CODITM, I.DESCRIPCION"
-        ' Precondition: a row must be selected in grdEquipos; there is no Count check here.
+        ' With no row selected in grdEquipos there is no model to filter by, so nothing is done.
+        If grdEquipos.SelectedRows.Count = 0 Then Exit Sub
         Modelo = Trim(grdEquipos.SelectedRows(0).Cells(1).Value)
 
         Dim i As Integer
