@@ -49,7 +49,7 @@ Public Class FormImpresionIngreso
     End Sub
 
     ''' <summary>
-    ''' Client, date, contacts and phones refresh only when the order list closes.
+    ''' Client, date, contacts and phones refresh when the order list closes, and on later order changes.
     ''' </summary>
     Private Sub comboOrden_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles comboOrden.DropDownClosed
         Me.btnImprimir.Enabled = True
@@ -74,6 +74,9 @@ Public Class FormImpresionIngreso
     End Sub
 
     Private Sub comboOrden_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboOrden.SelectedIndexChanged
+        If Me.btnImprimir.Enabled Then
+            comboOrden_DropDownClosed(sender, e)
+        End If
 
     End Sub
 
