@@ -255,7 +255,7 @@ Public Class FormNPI
 
             If mached.Count > 0 Then
                 ' Codes shorter than 15 characters are rejected here, before any search is done.
-                If txtCodigo.TextLength >= 15 Then
+                If txtCodigo.TextLength >= 15 AndAlso Regex.IsMatch(Mid(txtCodigo.Text, 1, 5), "^[0-9]+$") Then
 
 
                     ' Exactly 15 characters means one separator between the date parts. For
@@ -268,8 +268,8 @@ Public Class FormNPI
                         strFechaIngreso = Mid(txtCodigo.Text, 6, 2) & "/" & Mid(txtCodigo.Text, 10, 2) & "/" & Mid(txtCodigo.Text, 14, 4)
                     End If
                     oreparaciones.FechaInforme = strFechaIngreso
-                    ' The regex allows letters, so CInt throws if the first five characters are
-                    ' not all digits.
+                    ' The regex allows letters, so the first five characters are checked for
+                    ' digits above before CInt converts them.
                     oreparaciones.Numero = CInt(strNewVALUE)
                     oreparaciones.dataset.Clear()
                     BuscarCodigoInforme()
