@@ -378,13 +378,14 @@ Public Class FormReparaciones
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' [0-9] accepts ASCII digits only, and + needs at least one, so empty text is rejected.
-        ' Size is not checked: "0452" becomes 452, but a number above 2147483647 passes the
-        ' pattern and CInt throws OverflowException.
+        ' "0452" becomes 452, and a number above 2147483647 passes the pattern but is
+        ' rejected by TryParse.
         Dim r As New Regex("^[0-9]+$")
         Dim c As MatchCollection
+        Dim n As Integer
         c = r.Matches(txtOrden.Text)
-        If c.Count > 0 Then
-            oreparaciones.Numero = CInt(txtOrden.Text)
+        If c.Count > 0 AndAlso Integer.TryParse(txtOrden.Text, n) Then
+            oreparaciones.Numero = n
             oreparaciones.dataset.Clear()
             BuscarNumeroOrden()
 
@@ -408,9 +409,10 @@ Public Class FormReparaciones
             e.Handled = True
             Dim r As New Regex("^[0-9]+$")
             Dim c As MatchCollection
+            Dim n As Integer
             c = r.Matches(txtOrden.Text)
-            If c.Count > 0 Then
-                oreparaciones.Numero = CInt(txtOrden.Text)
+            If c.Count > 0 AndAlso Integer.TryParse(txtOrden.Text, n) Then
+                oreparaciones.Numero = n
                 oreparaciones.dataset.Clear()
                 BuscarNumeroOrden()
             Else
