@@ -129,6 +129,7 @@ Public Class FormRepuestos
         oRepuestos.DatasetRepuestos.Clear()
 
         MostrarTodos()
+        grdRepuestos.ClearSelection()
 
         Dim cuenta1 As Integer
         cuenta1 = grdRepuestos.RowCount
@@ -302,6 +303,13 @@ Public Class FormRepuestos
             oRepuestos.mId = id
             ActualizarGrilla()
         End If
+
+        Dim I As Integer
+        For I = 0 To grdRepuestos.RowCount - 1
+            If grdRepuestos.Rows(I).Cells(3).Value = "0" Then
+                grdRepuestos.Rows(I).DefaultCellStyle.BackColor = Color.LightPink 'cambiando el color de la fila
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -310,11 +318,23 @@ Public Class FormRepuestos
     ''' </summary>
     Private Sub grdEquipos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdEquipos.KeyUp
         If grdEquipos.SelectedRows.Count > 0 Then
-            Dim id As Integer = CInt(grdEquipos.SelectedRows(0).Cells(0).Value)
-            oRepuestos.DatasetRepuestos.Clear() 'borra los datos del dataset
-            oRepuestos.mId = id
-            ActualizarGrilla()
+            If grdEquipos.SelectedRows(0).Cells(1).Value = "TODOS     " Then
+                oRepuestos.DatasetRepuestos.Clear()
+                MostrarTodos()
+            Else
+                Dim id As Integer = CInt(grdEquipos.SelectedRows(0).Cells(0).Value)
+                oRepuestos.DatasetRepuestos.Clear() 'borra los datos del dataset
+                oRepuestos.mId = id
+                ActualizarGrilla()
+            End If
         End If
+
+        Dim I As Integer
+        For I = 0 To grdRepuestos.RowCount - 1
+            If grdRepuestos.Rows(I).Cells(3).Value = "0" Then
+                grdRepuestos.Rows(I).DefaultCellStyle.BackColor = Color.LightPink 'cambiando el color de la fila
+            End If
+        Next
 
     End Sub
 
