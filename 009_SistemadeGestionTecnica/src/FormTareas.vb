@@ -49,7 +49,7 @@ Public Class FormTareas
     End Sub
 
     Private Sub Salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If MsgBox("¿Esta seguro que desea Salir del Formulario Tareas?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario Tareas?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Show()
