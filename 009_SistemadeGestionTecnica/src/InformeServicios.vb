@@ -18,7 +18,13 @@ Public Class InformeServicios
     Public Telefono As String
     Public Contacto As String
 
-    Private Sub InformeServicios_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub InformeServicios_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+        Dim Documento As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.VisorServicio.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If Documento IsNot Nothing Then
+            Me.VisorServicio.ReportSource = Nothing
+            Documento.Dispose()
+        End If
+
         ' Borramos los repuestos temporales utilizados en la reparacion
         Try
             Dim Sql2 As String = "DELETE FROM TEMP_Repuestos WHERE Orden = '" & Replace(orden, "'", "''") & "'"
