@@ -187,6 +187,7 @@ Public Class IngresarEquipos
             contador = contador - 2
             grdEquiposIngresados.Rows.RemoveAt(contador)
             contador = contador + 1
+            Me.btnGuardar.Enabled = (contador > 1)
         End If
     End Sub
 
