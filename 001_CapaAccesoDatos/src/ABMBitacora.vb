@@ -33,7 +33,7 @@ Public Class ABMBitacora
             Return dato
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()

@@ -32,9 +32,9 @@ Public Class ABMEquipos
             End If
             Return dato
         Catch ex As Exception
-            ' A failure also returns 0, the same as an empty table.
+            ' A failure is passed on to the caller.
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()

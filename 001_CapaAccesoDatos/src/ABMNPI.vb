@@ -25,9 +25,9 @@ Public Class ABMNPI
             End If
             Return dato
         Catch ex As Exception
-            ' Errors also return 0.
+            ' Errors are passed on to the caller.
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            Return 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()

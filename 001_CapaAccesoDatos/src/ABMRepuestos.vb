@@ -35,7 +35,7 @@ Public Class ABMRepuestos
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerId = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()

@@ -28,7 +28,7 @@ Public Class ABMTareas
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerId = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()

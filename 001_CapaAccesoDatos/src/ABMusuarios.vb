@@ -128,7 +128,7 @@ Public Class ABMusuarios
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerIdDireccionUsuarios = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
@@ -150,7 +150,7 @@ Public Class ABMusuarios
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerIdContactoCliente = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
@@ -171,7 +171,7 @@ Public Class ABMusuarios
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerIdUsuarios = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
@@ -192,7 +192,7 @@ Public Class ABMusuarios
 
         Catch ex As Exception
             MsgBox(ex.Message & "  METODO: ObtenerId, CLASE: ADOSQLServer")
-            ObtenerIdTelefonos = 0
+            Throw
         Finally
             mCon.Close()
             mCon.Dispose()
