@@ -23,8 +23,7 @@ Public Class ABMFamiliaPatentes
 
 #Region "Metodos de Usuario"
     ''' <summary>
-    ''' Returns True only when this call opened the connection; if it was already open the result is
-    ''' False.
+    ''' Returns True once the connection is open, whether this call opened it or it already was.
     ''' </summary>
     Public Shared Function ConexionBase() As Boolean
 
@@ -33,6 +32,7 @@ Public Class ABMFamiliaPatentes
             mCon.Open()
             ConexionBase = True
         End If
+        Return True
     End Function
 
     Public Shared Function VerificarExistencia(ByVal Usuario As String) As Boolean

@@ -40,8 +40,12 @@ Public Class ABMusuarios
 
         cmd.Parameters("@usuario").Value = Usuario
 
-        Dim nRegs As Integer = CInt(cmd.ExecuteScalar())
-        mCon.Close()
+        Dim nRegs As Integer
+        Try
+            nRegs = CInt(cmd.ExecuteScalar())
+        Finally
+            mCon.Close()
+        End Try
         If nRegs = 0 Then Return False
         If Not (mCon Is Nothing) Then mCon.Dispose()
         Return True

@@ -73,9 +73,12 @@ Public Class Integridad
 
         cmd.Parameters("@repuesto").Value = repuesto
 
-        Dim count As Integer = cmd.ExecuteScalar()
-
-        mCon.Close()
+        Dim count As Integer
+        Try
+            count = cmd.ExecuteScalar()
+        Finally
+            mCon.Close()
+        End Try
 
         If count = 0 Then
             Return False
@@ -105,9 +108,12 @@ Public Class Integridad
 
         cmd.Parameters("@cliente").Value = cliente
 
-        Dim count As Integer = cmd.ExecuteScalar()
-
-        mCon.Close()
+        Dim count As Integer
+        Try
+            count = cmd.ExecuteScalar()
+        Finally
+            mCon.Close()
+        End Try
 
         If count = 0 Then
             Return False
