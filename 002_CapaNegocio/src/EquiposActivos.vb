@@ -632,19 +632,18 @@ Partial Public Class EquiposActivos
     End Sub
 
     ''' <summary>
-    ''' If ObtenerId returns 41, this returns 42, then 43 on the next call without asking the
-    ''' database again. A DBNull result, such as from an empty table, makes the first id 1.
+    ''' The database is read on every call, as Ordenes does, so repairs stored by other clients
+    ''' are counted. If ObtenerId returns 41, this returns 42. A DBNull result, such as from an
+    ''' empty table, makes the id 1.
     ''' </summary>
     Public Shared Function ObtenerProximoId() As Integer
         Dim response As Object
-        If ProximoId = 0 Then
-            response = CapaAccesoDatos.ABMReparaciones.ObtenerId("Reparaciones")
+        response = CapaAccesoDatos.ABMReparaciones.ObtenerId("Reparaciones")
 
-            If response Is DBNull.Value Then
-                ProximoId = 0
-            Else
-                ProximoId = response
-            End If
+        If response Is DBNull.Value Then
+            ProximoId = 0
+        Else
+            ProximoId = response
         End If
         ProximoId = ProximoId + 1
         Return ProximoId

@@ -114,6 +114,27 @@ Public Class Issue7ReparacionesTests
         Assert.Equal({"I7ING01", "I7ING02"}, orden.Cast(Of DataRow).Select(Function(r) CStr(r("Serie"))).ToArray())
         Assert.All(orden.Cast(Of DataRow), Sub(r) Assert.Equal({"5", "A", "710"}, {CStr(r("IDEstado")), CStr(r("Estado")).Trim(), CStr(r("IDCliente"))}))
         Assert.True(Formularios.MenuPrincipal.MainMenuStrip.Enabled)
+
+        ' Another workstation then stores the next order and repair; the next intake here takes ids
+        ' above theirs.
+        Dim ids = Filas("SELECT O.IDOrden, MAX(R.IDReparacion) FROM Reparaciones as R, OrdenServicio as O WHERE R.IDOrden=O.IDOrden AND O.Numero='" & numero & "' GROUP BY O.IDOrden")(0)
+        BaseDeDatos.Ejecutar("INSERT INTO OrdenServicio (IDOrden, Numero, FechaIngreso, Estado, IDCliente) VALUES (" & CInt(ids(0)) + 1 & ", '" & CInt(numero) + 1 & "', '01/03/2024', 'A', 710)")
+        BaseDeDatos.Ejecutar("INSERT INTO Reparaciones (IDReparacion, IDOrden, Serie, IDEstado, IDEquipo, IDUsuario, Falla, Observaciones) VALUES (" & CInt(ids(1)) + 1 & ", " & CInt(ids(0)) + 1 & ", 'I7OTRA', 5, 710, 1, '', '')")
+        Assert.Empty(Dialogos.Responder(Sub() Formularios.MenuPrincipal.IngresarEquiposToolStripMenuItem.PerformClick()).Textos)
+        f = Formularios.IngresarEquipos
+        numero = f.TxtNroOrden.Text
+        f.ComboClientes.SelectedIndex = f.ComboClientes.FindStringExact("I7 Ingreso SA")
+        For Each combo In {f.ComboSucursal, f.ComboContacto, f.ComboTelefono}
+            Evento(combo, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Next
+        Evento(f.grdEquipos, "OnCellContentClick", New DataGridViewCellEventArgs(1, Elegir(f.grdEquipos, 1, "I7M710")))
+        Evento(f.grdCN, "OnCellContentClick", New DataGridViewCellEventArgs(2, Elegir(f.grdCN, 2, "CN710")))
+        f.TxtSerial.Text = "I7ING03"
+        f.Button1.PerformClick()
+        Assert.Empty(Dialogos.Responder(Sub() f.btnGuardar.PerformClick()).Textos)
+        Formularios.FrmOrdenIngreso.Close()
+        Formularios.FrmEtiquetaIngreso.Close()
+        Assert.Equal("I7ING03", CStr(Filas("SELECT R.Serie FROM Reparaciones as R, OrdenServicio as O WHERE R.IDOrden=O.IDOrden AND O.Numero='" & numero & "'")(0)(0)))
     End Sub
 
     <Fact>
