@@ -16,10 +16,16 @@ Public Class InformePresupuestos
 
 
     ''' <summary>
-    ''' Deactivate fires every time the window loses focus, not only on close. So the temporary
-    ''' parts of this order are deleted whenever another window is activated.
+    ''' When the window closes, the report is released and the temporary parts of this order are
+    ''' deleted.
     ''' </summary>
-    Private Sub InformePresupuestos_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub InformePresupuestos_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+        Dim Documento As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.VisorPresupuesto.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If Documento IsNot Nothing Then
+            Me.VisorPresupuesto.ReportSource = Nothing
+            Documento.Dispose()
+        End If
+
         ' Borramos los repuestos temporales utilizados en la reparacion
         Try
             ' Doubling single quotes keeps the value inside the SQL literal. For example, A'1
