@@ -151,6 +151,9 @@ Public Class Issue7ReparacionesTests
             f.btnBuscar.PerformClick()
             Assert.Equal({"I7S7201"}, Columna(f.grdReparaciones, 1))
             f.TabControl1.SelectedTab = f.TpOrden
+            ' An order number beyond the Integer range is refused with the message.
+            f.txtOrden.Text = "99999999999"
+            Assert.Single(Dialogos.Responder(Sub() f.Button4.PerformClick()).Textos)
             f.txtOrden.Text = "7200"
             f.Button4.PerformClick()
             Assert.Equal({"I7S7200", "I7S7201"}, Columna(f.grdReparaciones, 1).OrderBy(Function(s) s))
@@ -159,10 +162,12 @@ Public Class Issue7ReparacionesTests
             Assert.Equal(2, f.grdReparaciones.Rows.Count)
             Assert.Equal("I7 Lista SA", IngresarEquipos.cliente)
 
-            ' Modificar: new state and repair date.
+            ' Modificar: new state and repair date. Opening the PENDIENTE repair keeps its task.
+            BaseDeDatos.Ejecutar("UPDATE Reparaciones SET Tarea = 'Cambio de placa' WHERE IDReparacion = 7201")
             Elegir(f.grdReparaciones, 1, "I7S7200")
             f.btnModificar.PerformClick()
             Dim a = Application.OpenForms.OfType(Of ABMReparaciones).Single()
+            Assert.Equal("Cambio de placa", a.txtTarea.Text)
             a.ComboBox1.SelectedIndex = a.ComboBox1.FindStringExact("DEPOSITO")
             a.txtEgreso.Text = "02/03/2024"
             Dialogos.Responder(Sub() a.btnGuardar.PerformClick())
@@ -289,11 +294,13 @@ Public Class Issue7ReparacionesTests
         Dim f = Formularios.FormNPI
         Assert.Contains("I7S7500", Columna(f.grdReparaciones, 3))
         Dim enter = Sub() Evento(f.txtCodigo, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-        f.txtCodigo.Text = "7500"
-        Dim d = Dialogos.Responder(enter)
-        Assert.Equal({"Por Favor verifique que el Código de Informe ingresado sea el correcto."}, d.Textos)
+        ' Too short, or letters where the order number goes.
+        For Each codigo In {"7500", "AB50005-03-2024"}
+            f.txtCodigo.Text = codigo
+            Assert.Equal({"Por Favor verifique que el Código de Informe ingresado sea el correcto."}, Dialogos.Responder(enter).Textos)
+        Next
         f.txtCodigo.Text = "0750005-03-2024"
-        d = Dialogos.Responder(enter, {DialogResult.OK}, {"4711"})
+        Dim d = Dialogos.Responder(enter, {DialogResult.OK}, {"4711"})
         Assert.Contains("El número de NPI se asigno correctamente.", d.Textos)
         Assert.Equal("4711", CStr(Filas("SELECT N.NPI FROM NPI as N, Reparaciones as R WHERE R.IDNPI=N.IDNPI AND R.IDReparacion=7501")(0)(0)))
         Dim i = Columna(f.grdReparaciones, 3).IndexOf("I7S7500")
