@@ -68,7 +68,7 @@ Public Class FormClientes
     End Sub
 
     Private Sub Salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim mensaje As MsgBoxResult = MsgBox("¿Esta seguro que desea Salir del Formulario Clientes?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Información del Sistema")
+        Dim mensaje As MsgBoxResult = MsgBox("¿Esta seguro que desea Salir del Formulario Clientes?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Información del Sistema")
         ' Answering No leaves this form open and the menu unchanged.
         If mensaje = MsgBoxResult.Yes Then
             Me.Close()

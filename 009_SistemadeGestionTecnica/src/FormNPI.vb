@@ -10,7 +10,7 @@ Public Class FormNPI
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' The main menu is shown and re-enabled only after this form closes.
-        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Show()
@@ -19,7 +19,7 @@ Public Class FormNPI
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Show()
@@ -28,7 +28,7 @@ Public Class FormNPI
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Show()

@@ -162,7 +162,7 @@ Public Class FormReparaciones
     Private Sub Salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim x As Integer
 
-        x = MsgBox("¿Esta seguro que desea Salir del Formulario Reparaciones?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Información del Sistema")
+        x = MsgBox("¿Esta seguro que desea Salir del Formulario Reparaciones?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Información del Sistema")
         If x = vbYes Then
             Me.Close()
             Me.Dispose()
@@ -174,7 +174,7 @@ Public Class FormReparaciones
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim x As Integer
-        x = MsgBox("¿Esta seguro que desea Salir del Formulario Reparaciones?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Información del Sistema")
+        x = MsgBox("¿Esta seguro que desea Salir del Formulario Reparaciones?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Información del Sistema")
         If x = vbYes Then
             Me.Close()
             Me.Dispose()

@@ -151,7 +151,7 @@ Public Class FormRepuestos
     ''' After closing, the menu is shown again and its menu strip re-enabled.
     ''' </summary>
     Private Sub Salir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If MsgBox("¿Esta seguro que desea Salir del Formulario Equipos?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.Exclamation, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea Salir del Formulario Equipos?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Información del Sistema") = MsgBoxResult.Yes Then
             Me.Close()
             Me.Dispose()
             MenuPrincipal.Show()

@@ -28,7 +28,7 @@ Public Class IngresarEquipos
 
         ' Leaving deletes the order reserved in Load, found by its number, so it is not left
         ' reserved.
-        If MsgBox("¿Esta seguro que desea regresar al menu principal?. Los datos ingresados en la Orden de Servicio se perderan.", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Información del Sistema") = MsgBoxResult.Yes Then
+        If MsgBox("¿Esta seguro que desea regresar al menu principal?. Los datos ingresados en la Orden de Servicio se perderan.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Información del Sistema") = MsgBoxResult.Yes Then
 
             Dim Numero As New Ordenes
             Numero.NumeroOrden = TxtNroOrden.Text
