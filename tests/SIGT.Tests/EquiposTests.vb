@@ -1,4 +1,4 @@
-' Issue 6: equipment models (with CN codes), spare parts and frequent tasks, through the program's
+' Equipment models (with CN codes), spare parts and frequent tasks, through the program's
 ' own forms as the menu opens them.
 
 Imports System.IO
@@ -9,7 +9,7 @@ Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue6EquiposTests
+Public Class EquiposTests
     Public Sub New(bd As BaseDeDatos)
     End Sub
 

@@ -1,4 +1,4 @@
-' Issue 10: CapaNegocio calls that no screen reaches, run as the program would call them, with
+' CapaNegocio calls that no screen reaches, run as the program would call them, with
 ' the rows they leave in the database. (Backup / restore: PruebasDatos.vb, class Respaldo.)
 
 Imports CapaAccesoDatos.ProveedorDeDatos
@@ -6,7 +6,7 @@ Imports CapaNegocio
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue10NegocioTests
+Public Class NegocioTests
     Public Sub New(bd As BaseDeDatos)
     End Sub
 

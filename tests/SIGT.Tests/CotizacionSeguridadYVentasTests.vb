@@ -1,4 +1,4 @@
-' Issue 9: dollar rate, audit log, permissions, sales orders, sales clients, sold units and the
+' Dollar rate, audit log, permissions, sales orders, sales clients, sold units and the
 ' intranet pages, through the program's own forms as the menu opens them.
 
 Imports System.Reflection
@@ -7,7 +7,7 @@ Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue9Tests
+Public Class CotizacionSeguridadYVentasTests
     Implements IDisposable
     Public Sub New(bd As BaseDeDatos)
     End Sub

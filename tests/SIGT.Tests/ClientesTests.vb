@@ -1,4 +1,4 @@
-' Issue 5: clients (register, rename, delete), their addresses, contacts and phones, and their
+' Clients (register, rename, delete), their addresses, contacts and phones, and their
 ' discounts, through the program's own forms as the menu opens them.
 
 Imports CapaAccesoDatos.ProveedorDeDatos
@@ -8,7 +8,7 @@ Imports System.Reflection
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue5ClientesTests
+Public Class ClientesTests
     Public Sub New(bd As BaseDeDatos)
     End Sub
 

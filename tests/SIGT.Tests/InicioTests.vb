@@ -1,11 +1,11 @@
-' Issue 2: the login and the start (main menu) through the program's own forms.
+' The login and the start (main menu) through the program's own forms.
 
 Imports CapaNegocio
 Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue2InicioTests
+Public Class InicioTests
     Public Sub New(bd As BaseDeDatos)
     End Sub
 
@@ -55,6 +55,8 @@ Public Class Issue2InicioTests
         menu.BitacoraToolStripMenuItem.PerformClick()
         Assert.True(Global.Sistema_de_Gestion_Tecnica.My.MyProject.Forms.FormBitacora.Visible)
         Assert.False(menu.Enabled)
+        Dialogos.Responder(Sub() Global.Sistema_de_Gestion_Tecnica.My.MyProject.Forms.FormBitacora.Button1.PerformClick(), {DialogResult.Yes})
+        Assert.True(menu.Enabled)
         menu.Close()
     End Sub
 End Class

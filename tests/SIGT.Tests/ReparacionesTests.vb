@@ -1,4 +1,4 @@
-' Issue 7: intake of devices, the repair list with its manual edits, repair or quote, the internal
+' Intake of devices, the repair list with its manual edits, repair or quote, the internal
 ' note and the NPI, through the program's own forms as the menu opens them.
 
 Imports System.Reflection
@@ -8,7 +8,7 @@ Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue7ReparacionesTests
+Public Class ReparacionesTests
     Implements IDisposable
     Public Sub New(bd As BaseDeDatos)
         VariablesGlobales.IDUsuario = 1

@@ -1,4 +1,4 @@
-' Issue 8: the reports opened by the program's own forms, through the Crystal Reports stand-in
+' The reports opened by the program's own forms, through the Crystal Reports stand-in
 ' (stubs/CrystalDecisions) and the .rpt files that ship with the program.
 
 Imports System.Reflection
@@ -9,7 +9,7 @@ Imports Sistema_de_Gestion_Tecnica
 Imports Xunit
 
 <Collection("BaseDeDatos")>
-Public Class Issue8Informes
+Public Class InformesTests
     Public Sub New(bd As BaseDeDatos)
     End Sub
 
