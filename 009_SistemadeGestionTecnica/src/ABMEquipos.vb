@@ -213,7 +213,7 @@ Public Class ABMEquipos
 
         End Select
     End Sub
-    Private Sub CiudadesModificar_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub ABMEquipos_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Runs whenever this form loses activation, including when it closes, so the list on
         ' EquiposABM is reloaded after each change.
         EquiposABM.ActualizarGrilla()

@@ -88,20 +88,20 @@ Public Class InformePresupuestos
             ' the peso sum. Otherwise the dollar label and dollar sum are hidden.
             If TotalDolares = True Then
                 ' Mostar el Total En Dolares
-                Dim txtEuro As CrystalDecisions.CrystalReports.Engine.TextObject
-                txtEuro = Reporte.ReportDefinition.ReportObjects("txtPesos")
-                txtEuro.Text = ""
-                Dim OcultarTotalDolares As CrystalDecisions.CrystalReports.Engine.ReportObject
-                OcultarTotalDolares = Reporte.ReportDefinition.ReportObjects("SumaTotalPesos1")
-                OcultarTotalDolares.ObjectFormat.EnableSuppress = True
+                Dim txtPesos As CrystalDecisions.CrystalReports.Engine.TextObject
+                txtPesos = Reporte.ReportDefinition.ReportObjects("txtPesos")
+                txtPesos.Text = ""
+                Dim OcultarTotalPesos As CrystalDecisions.CrystalReports.Engine.ReportObject
+                OcultarTotalPesos = Reporte.ReportDefinition.ReportObjects("SumaTotalPesos1")
+                OcultarTotalPesos.ObjectFormat.EnableSuppress = True
             Else
                 ' Mostar el Total En Pesos
                 Dim txtDolar As CrystalDecisions.CrystalReports.Engine.TextObject
                 txtDolar = Reporte.ReportDefinition.ReportObjects("txtDolares")
                 txtDolar.Text = ""
-                Dim OcultarTotalEuro As CrystalDecisions.CrystalReports.Engine.ReportObject
-                OcultarTotalEuro = Reporte.ReportDefinition.ReportObjects("SumaTotalDolares1")
-                OcultarTotalEuro.ObjectFormat.EnableSuppress = True
+                Dim OcultarTotalDolares As CrystalDecisions.CrystalReports.Engine.ReportObject
+                OcultarTotalDolares = Reporte.ReportDefinition.ReportObjects("SumaTotalDolares1")
+                OcultarTotalDolares.ObjectFormat.EnableSuppress = True
             End If
 
 
@@ -145,20 +145,20 @@ Public Class InformePresupuestos
 
             If TotalDolares = True Then
                 ' Mostar el Total En Dolares
-                Dim txtEuro As CrystalDecisions.CrystalReports.Engine.TextObject
-                txtEuro = Reporte.ReportDefinition.ReportObjects("txtPesos")
-                txtEuro.Text = ""
-                Dim OcultarTotalDolares As CrystalDecisions.CrystalReports.Engine.ReportObject
-                OcultarTotalDolares = Reporte.ReportDefinition.ReportObjects("SumaTotalPesos1")
-                OcultarTotalDolares.ObjectFormat.EnableSuppress = True
+                Dim txtPesos As CrystalDecisions.CrystalReports.Engine.TextObject
+                txtPesos = Reporte.ReportDefinition.ReportObjects("txtPesos")
+                txtPesos.Text = ""
+                Dim OcultarTotalPesos As CrystalDecisions.CrystalReports.Engine.ReportObject
+                OcultarTotalPesos = Reporte.ReportDefinition.ReportObjects("SumaTotalPesos1")
+                OcultarTotalPesos.ObjectFormat.EnableSuppress = True
             Else
                 ' Mostar el Total En Pesos
                 Dim txtDolar As CrystalDecisions.CrystalReports.Engine.TextObject
                 txtDolar = Reporte.ReportDefinition.ReportObjects("txtDolares")
                 txtDolar.Text = ""
-                Dim OcultarTotalEuro As CrystalDecisions.CrystalReports.Engine.ReportObject
-                OcultarTotalEuro = Reporte.ReportDefinition.ReportObjects("SumaTotalDolares1")
-                OcultarTotalEuro.ObjectFormat.EnableSuppress = True
+                Dim OcultarTotalDolares As CrystalDecisions.CrystalReports.Engine.ReportObject
+                OcultarTotalDolares = Reporte.ReportDefinition.ReportObjects("SumaTotalDolares1")
+                OcultarTotalDolares.ObjectFormat.EnableSuppress = True
             End If
 
         End If
