@@ -317,25 +317,8 @@ Public Class FormRepuestos
     ''' the row just reached.
     ''' </summary>
     Private Sub grdEquipos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdEquipos.KeyUp
-        If grdEquipos.SelectedRows.Count > 0 Then
-            If grdEquipos.SelectedRows(0).Cells(1).Value = "TODOS     " Then
-                oRepuestos.DatasetRepuestos.Clear()
-                MostrarTodos()
-            Else
-                Dim id As Integer = CInt(grdEquipos.SelectedRows(0).Cells(0).Value)
-                oRepuestos.DatasetRepuestos.Clear() 'borra los datos del dataset
-                oRepuestos.mId = id
-                ActualizarGrilla()
-            End If
-        End If
-
-        Dim I As Integer
-        For I = 0 To grdRepuestos.RowCount - 1
-            If grdRepuestos.Rows(I).Cells(3).Value = "0" Then
-                grdRepuestos.Rows(I).DefaultCellStyle.BackColor = Color.LightPink 'cambiando el color de la fila
-            End If
-        Next
-
+        ' Same as a click on the row just reached, the TODOS row and the stock colours included.
+        grdEquipos_CellClick(sender, Nothing)
     End Sub
 
     Friend Sub LimpiarGrilla()
