@@ -23,6 +23,11 @@ Public Class FormServicio
     ''' were added in this session and 1 means none.
     ''' </summary>
     Dim contador As Integer = 1
+    ''' <summary>
+    ''' Set when a REPARADO device is repaired or quoted again: btnGuardar_Click then deletes its stored
+    ''' used parts before it inserts the grid rows, so leaving without saving keeps them.
+    ''' </summary>
+    Dim BorrarRepuestosUtilizados As Boolean
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -351,6 +356,19 @@ Public Class FormServicio
         MsgBox("La reparacion ha sido cargada con exito en el sistema.! ", MsgBoxStyle.Information, "Informacion del Sistema")
 
 
+        If BorrarRepuestosUtilizados Then
+            Dim sqldelete As String
+            Try
+                sqldelete = Nothing
+                sqldelete = "DELETE FROM RepuestosUtilizados WHERE Orden = '" & TextoSql(txtOrden.Text) & "' AND Serie ='" & TextoSql(txtSerie.Text) & "'"
+
+                Conexion.ExecuteNonQuery(sqldelete)
+
+            Catch ex As Exception
+                Throw New ApplicationException("Fallo al borrar los repuestos utilizados", ex)
+            End Try
+        End If
+
         Dim i As Integer
         ' This local shadows the field contador. Here it holds the number of grid rows.
         Dim contador As Integer = grdRepUsados.Rows.Count
@@ -548,7 +566,8 @@ Public Class FormServicio
 
     ''' <summary>
     ''' CheckedChanged also fires when the button is unchecked. Moving from this option to another
-    ''' still resets the totals, clears grdRepUsados and, for REPARADO, runs the delete.
+    ''' still resets the totals, clears grdRepUsados and, for REPARADO, marks the stored parts for
+    ''' Guardar to delete.
     ''' </summary>
     Private Sub rdReparacion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdReparacion.CheckedChanged
 
@@ -577,18 +596,9 @@ Public Class FormServicio
 
         If txtEstadoReparacion.Text = "REPARADO" Then
 
-            ' The stored used parts for this order and serial are deleted as soon as the option
-            ' changes, before Guardar. btnGuardar_Click inserts the grid rows again.
-            Dim sqldelete As String
-            Try
-                sqldelete = Nothing
-                sqldelete = "DELETE FROM RepuestosUtilizados WHERE Orden = '" & TextoSql(txtOrden.Text) & "' AND Serie ='" & TextoSql(txtSerie.Text) & "'"
-
-                Conexion.ExecuteNonQuery(sqldelete)
-
-            Catch ex As Exception
-                Throw New ApplicationException("Fallo al borrar los repuestos utilizados", ex)
-            End Try
+            ' The stored used parts for this order and serial are deleted by Guardar, before it
+            ' inserts the grid rows again.
+            BorrarRepuestosUtilizados = True
 
         End If
 

@@ -257,6 +257,22 @@ Public Class ReparacionesTests
             Assert.Equal(manoObra + 114 * dolar, CDbl(fila(3)), 2)
             Assert.Equal(manoObra / dolar + 114, CDbl(fila(4)), 2)
             Assert.Equal(3, Filas("SELECT PrecioVenta FROM RepuestosUtilizados WHERE Serie='I7S7600'").Count)
+
+            ' Now REPARADO: choosing a new repair and leaving without saving keeps the stored parts;
+            ' saving the new one replaces them.
+            For Each guardar In {False, True}
+                Dialogos.Responder(Sub() Evento(f.grdReparaciones, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(f.grdReparaciones, 1, "I7S7600"))), {DialogResult.Yes})
+                s = Formularios.FormServicio
+                Assert.Equal("REPARADO", s.txtEstadoReparacion.Text)
+                s.rdReparacion.Checked = True
+                If guardar Then
+                    Evento(s.grdRepuestos, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, Elegir(s.grdRepuestos, 1, "I7P763")))
+                    Dialogos.Responder(Sub() s.btnGuardar.PerformClick())
+                Else
+                    Dialogos.Responder(Sub() s.Button1.PerformClick(), {DialogResult.Yes})
+                End If
+                Assert.Equal(If(guardar, 1, 3), Filas("SELECT PrecioVenta FROM RepuestosUtilizados WHERE Serie='I7S7600'").Count)
+            Next
         Finally
             CerrarReparaciones()
         End Try
