@@ -71,9 +71,8 @@ Public Class FormImpresionServicios
         ' A report still open would not load again on Show: it is closed and a new one is made.
         InformeServicios.Close()
 
-        ' Flags left by an earlier report are cleared, then the order's repairs in deposit, or only
-        ' the chosen serial, are flagged for the report.
-        ProveedorDeDatos.Conexion.ExecuteNonQuery("UPDATE Reparaciones SET DVInforme = 0 WHERE DVInforme = 1")
+        ' Flags left on this order by an earlier report are cleared (other orders keep theirs),
+        ' then the order's repairs in deposit, or only the chosen serial, are flagged for the report.
         Dim Marcados As Integer
         Dim Sql As String = "UPDATE Reparaciones SET DVInforme = 1 WHERE IDEstado = 2 AND IDOrden IN (SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero)"
         If Me.rdUnEquipo.Checked Then Sql = Sql & " AND Serie = @Serie"
@@ -82,6 +81,9 @@ Public Class FormImpresionServicios
             cmd.Parameters.AddWithValue("@Numero", Me.comboOrden.Text)
             If Me.rdUnEquipo.Checked Then cmd.Parameters.AddWithValue("@Serie", Me.comboSerie.Text)
             cn.Open()
+            Dim Limpiar As New SqlCommand("UPDATE Reparaciones SET DVInforme = 0 WHERE DVInforme = 1 AND IDOrden IN (SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero)", cn)
+            Limpiar.Parameters.AddWithValue("@Numero", Me.comboOrden.Text)
+            Limpiar.ExecuteNonQuery()
             Marcados = cmd.ExecuteNonQuery()
         End Using
         If Marcados = 0 Then

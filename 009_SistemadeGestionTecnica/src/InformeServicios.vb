@@ -35,10 +35,16 @@ Public Class InformeServicios
 
         ' This step runs only if the parts delete succeeded, because the Catch above rethrows.
         Try
-            ' This clears the flag on every flagged repair, not only this order's. The report
-            ' selects DVInforme = 1, so repairs must be flagged again before the next report.
-            Dim Sql As String = "UPDATE Reparaciones SET DVInforme=0 WHERE DVInforme=1"
-            ProveedorDeDatos.Conexion.ExecuteNonQuery(Sql)
+            ' This clears the flag on this order's repairs only; another order flagged for its own
+            ' report keeps it. The report selects DVInforme = 1, so repairs must be flagged again
+            ' before the next report.
+            Dim Sql As String = "UPDATE Reparaciones SET DVInforme=0 WHERE DVInforme=1 AND IDOrden IN (SELECT IDOrden FROM OrdenServicio WHERE Numero = @Numero)"
+            Using cn As New SqlClient.SqlConnection(ProveedorDeDatos.Conexion.StrConnection)
+                Dim cmd As New SqlClient.SqlCommand(Sql, cn)
+                cmd.Parameters.AddWithValue("@Numero", orden)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
         Catch ex As Exception
             Throw New ApplicationException("Fallo al borrar los Digitos Verificadores de los equipos incluidos en Informes de Servicio", ex)
         End Try

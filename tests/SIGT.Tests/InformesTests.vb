@@ -53,6 +53,9 @@ Public Class InformesTests
     <Fact>
     Public Sub InformeDeServicioMarcaYMuestraLosEquiposEnDeposito()
         Orden(803, "8803", 2, 2, 5)
+        ' Another order's device already flagged for its own report keeps its flag.
+        Orden(806, "8806", 2)
+        BaseDeDatos.Ejecutar("UPDATE Reparaciones SET DVInforme = 1 WHERE IDOrden = 806")
         Dim texto As String = Nothing
         ' The whole order without charge, then one device under warranty: the second report lists
         ' that device alone, not the ones flagged for the first.
@@ -75,6 +78,7 @@ Public Class InformesTests
             Assert.DoesNotContain("A FACTURAR", texto)
         Next
         Assert.DoesNotContain("S803-1", texto)
+        Assert.Equal(1, CInt(CapaAccesoDatos.ProveedorDeDatos.Conexion.ExecuteDataset("SELECT DVInforme FROM Reparaciones WHERE IDOrden = 806").Tables(0).Rows(0)(0)))
     End Sub
 
     <Fact>
