@@ -179,12 +179,14 @@ Public Class ABMEquipos
                     mEquipoABM = New Equipos
                 End If
 
+                ' In Modificacion an unchanged model is this equipment itself, not a duplicate.
+                Dim MismoModelo As Boolean = (mOperacion = TipoOperacion.Modificacion AndAlso txtModelo.Text = mEquipoABM.Equipo)
                 mEquipoABM.Equipo = txtModelo.Text
                 mEquipoABM.Descripcion = txtDescripcion.Text
 
-                ' The model is saved only when ValidarEquipo returns False. Any other result shows
-                ' the duplicate message and keeps the form open.
-                If (Not mEquipoABM.ValidarEquipo) Then
+                ' Otherwise the model is saved only when ValidarEquipo returns False. Any other
+                ' result shows the duplicate message and keeps the form open.
+                If MismoModelo OrElse (Not mEquipoABM.ValidarEquipo) Then
                     mEquipoABM.Guardar()
                     Me.Close()
                 Else
@@ -286,12 +288,12 @@ Public Class ABMEquipos
 
     End Sub
     ''' <summary>
-    ''' In Modificacion, Guardar is shown only while the model differs from the stored one, as
-    ''' ABMClientes does for its name.
+    ''' In Modificacion, Guardar is shown only while the model or the description differs from
+    ''' the stored one, as ABMClientes does for its name.
     ''' </summary>
-    Private Sub txtModelo_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtModelo.TextChanged
+    Private Sub txtModelo_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtModelo.TextChanged, txtDescripcion.TextChanged
         If mOperacion = TipoOperacion.Modificacion Then
-            btnGuardar.Visible = (txtModelo.Text <> mEquipoABM.Equipo)
+            btnGuardar.Visible = (txtModelo.Text <> mEquipoABM.Equipo OrElse txtDescripcion.Text <> mEquipoABM.Descripcion)
             btnCancelar.Text = If(btnGuardar.Visible, "Cancelar", "Aceptar")
         End If
     End Sub

@@ -67,6 +67,12 @@ Public Class EquiposTests
         f.btnGuardar.PerformClick()
         Assert.Contains("Colector de datos X", Columna(Formularios.EquiposABM.grdEquipos, 2))
         Assert.Equal("I6-CK3X", CStr(Filas("SELECT Modelo FROM Equipos WHERE IDEquipo = " & id)(0)(0)))
+        ' The description alone is saved too, and the unchanged model is no duplicate.
+        f = Abrir(New ABMEquipos With {.Operacion = ABMEquipos.TipoOperacion.Modificacion, .EquipoAEditar = New Equipos(id)})
+        f.txtDescripcion.Text = "Colector de datos Y"
+        d = Dialogos.Responder(Sub() f.btnGuardar.PerformClick())
+        Assert.Empty(d.Textos)
+        Assert.Equal("Colector de datos Y", CStr(Filas("SELECT Descripcion FROM Equipos WHERE IDEquipo = " & id)(0)(0)))
 
         f = Abrir(New ABMEquipos With {.Operacion = ABMEquipos.TipoOperacion.Baja, .EquipoAEditar = New Equipos(id)})
         Dialogos.Responder(Sub() f.btnGuardar.PerformClick())
