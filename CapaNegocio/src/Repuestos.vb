@@ -140,6 +140,7 @@ Partial Public Class Repuestos
 
     Public Sub New(ByVal pDr As DataRow)
         MostrarRepuesto(pDr)
+        mId1 = mId
     End Sub
 
     ''' <summary>

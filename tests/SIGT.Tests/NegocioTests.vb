@@ -91,6 +91,17 @@ Public Class NegocioTests
     End Sub
 
     <Fact>
+    Public Sub RepuestoCargadoDeUnaFilaSeModificaEnSuFila()
+        BaseDeDatos.Ejecutar("INSERT INTO Repuestos (IDRepuesto, NroParte, Descripcion, IDEstado, IDEquipo, Stock) VALUES (1010, 'P1010', 'Bateria', 1, 1, 2)")
+        BaseDeDatos.Ejecutar("INSERT INTO PrecioRepuesto (IDPrecio, IDRepuesto, IDEquipo, Costo, Venta, Fecha, Multi) VALUES (1010, 1010, 1, '1', '40', '01/01/2014', '')")
+        Dim fila = New Repuestos().TodosRepuestos().Tables(0).Select("IDRepuesto = 1010").Single()
+        Dim r As New Repuestos(fila) With {.Descripcion = "Bateria de litio", .PrecioVenta = "45"}
+        r.Guardar()
+        Assert.Equal("Bateria de litio", CStr(Filas("SELECT Descripcion FROM Repuestos WHERE IDRepuesto = 1010")(0)(0)))
+        Assert.Equal({"1010", "45"}, {CStr(Filas("SELECT IDRepuesto FROM PrecioRepuesto WHERE IDPrecio = 1010")(0)(0)), CStr(Filas("SELECT Venta FROM PrecioRepuesto WHERE IDPrecio = 1010")(0)(0))})
+    End Sub
+
+    <Fact>
     Public Sub MercaderiaNumeraTrasElMayorIngreso()
         BaseDeDatos.Ejecutar("INSERT INTO IngresoMercaderia (ID) VALUES (41)")
         Assert.Equal(42, Mercaderia.ObtenerProximoId())
