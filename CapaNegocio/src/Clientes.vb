@@ -235,11 +235,13 @@ Partial Public Class Clientes
     Public Overridable Sub GuardarCliente()
 
         Dim lStrSql As String
+        Dim lEsNuevo As Boolean
 
         If mId = 0 Then
 
-            ' mId is assigned before the insert runs. If the insert then fails, mId keeps the new
-            ' id, so a second call issues an UPDATE.
+            ' mId is assigned before the insert runs, and goes back to 0 if the insert stores no
+            ' row, so a second call inserts again.
+            lEsNuevo = True
             mId = ObtenerProximoId()
             ' Single quotes are doubled so the value stays inside the SQL string literal; a'b
             ' becomes a''b.
@@ -256,7 +258,8 @@ Partial Public Class Clientes
 
         Try
 
-            ProveedorDeDatos.Conexion.ExecuteNonQuery(lStrSql)
+            ' ExecuteNonQuery shows a failed statement's error itself and returns 0.
+            If ProveedorDeDatos.Conexion.ExecuteNonQuery(lStrSql) = 0 AndAlso lEsNuevo Then mId = 0
 
         Catch ex As Exception
 
