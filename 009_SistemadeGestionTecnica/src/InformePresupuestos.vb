@@ -47,8 +47,10 @@ Public Class InformePresupuestos
         If Completa = True Then
             Dim Reporte As New ReportePresupuesto
             Reporte.Load("ReportePresupuesto.rpt")
-            Reporte.DataSourceConnections(0).SetConnection("dbserver.example\SQLEXPRESS", "SIGT", False)
-            Reporte.DataSourceConnections(0).SetLogon("Admin", "<password>")
+            ' The report logs on with the server, user and password of the program's connection string.
+            Dim Datos As New SqlClient.SqlConnectionStringBuilder(ProveedorDeDatos.Conexion.StrConnection)
+            Reporte.DataSourceConnections(0).SetConnection(Datos.DataSource, "SIGT", False)
+            Reporte.DataSourceConnections(0).SetLogon(Datos.UserID, Datos.Password)
 
             With Reporte
                 ' Only repairs with IDEstado 8 are selected. Every value is compared as a quoted
@@ -111,8 +113,10 @@ Public Class InformePresupuestos
 
             Dim Reporte As New ReportePresupuesto
             Reporte.Load("ReportePresupuesto.rpt")
-            Reporte.DataSourceConnections(0).SetConnection("dbserver.example\SQLEXPRESS", "SIGT", False)
-            Reporte.DataSourceConnections(0).SetLogon("Admin", "<password>")
+            ' The report logs on with the server, user and password of the program's connection string.
+            Dim Datos As New SqlClient.SqlConnectionStringBuilder(ProveedorDeDatos.Conexion.StrConnection)
+            Reporte.DataSourceConnections(0).SetConnection(Datos.DataSource, "SIGT", False)
+            Reporte.DataSourceConnections(0).SetLogon(Datos.UserID, Datos.Password)
 
             With Reporte
                 ' Same filter as the full quote, plus the serial, so Serie must be set when

@@ -55,8 +55,10 @@ Public Class InformeServicios
 
         Dim Reporte As New ReporteServicios
         Reporte.Load("ReporteServicios.rpt")
-        Reporte.DataSourceConnections(0).SetConnection("dbserver.example\SQLEXPRESS", "SIGT", False)
-        Reporte.DataSourceConnections(0).SetLogon("Admin", "<password>")
+        ' The report logs on with the server, user and password of the program's connection string.
+        Dim Datos As New SqlClient.SqlConnectionStringBuilder(ProveedorDeDatos.Conexion.StrConnection)
+        Reporte.DataSourceConnections(0).SetConnection(Datos.DataSource, "SIGT", False)
+        Reporte.DataSourceConnections(0).SetLogon(Datos.UserID, Datos.Password)
 
         With Reporte
 

@@ -14,9 +14,11 @@ Public Class Conexion
      "User ID=Admin;" & _
      "Pwd=<password>")
 
-    Public Shared StrConnection2 As String = "Provider=SQLOLEDB;; Data source = sqlserver.example\SQLEXPRESS; initial catalog = SIGT; user id = Admin; password = <password>"
+    ' The OLE DB connection strings, with their users and passwords, are read from the program's
+    ' settings (App.config: SIGTOleDb and BAS).
+    Public Shared StrConnection2 As String = System.Configuration.ConfigurationManager.ConnectionStrings("SIGTOleDb")?.ConnectionString
 
-    Public Shared ConexionBAS As String = "Provider=SQLOLEDB;; Data Source=appserver.example;User ID=usuario_app;Pwd=<password>"
+    Public Shared ConexionBAS As String = System.Configuration.ConfigurationManager.ConnectionStrings("BAS")?.ConnectionString
 
 #Region "Función ExecuteNonQuery"
     Public Shared Function ExecuteNonQuery(ByVal pCommandText As String) As Integer
