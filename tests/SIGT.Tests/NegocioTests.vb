@@ -98,7 +98,8 @@ Public Class NegocioTests
         Dim r As New Repuestos(fila) With {.Descripcion = "Bateria de litio", .PrecioVenta = "45"}
         r.Guardar()
         Assert.Equal("Bateria de litio", CStr(Filas("SELECT Descripcion FROM Repuestos WHERE IDRepuesto = 1010")(0)(0)))
-        Assert.Equal({"1010", "45"}, {CStr(Filas("SELECT IDRepuesto FROM PrecioRepuesto WHERE IDPrecio = 1010")(0)(0)), CStr(Filas("SELECT Venta FROM PrecioRepuesto WHERE IDPrecio = 1010")(0)(0))})
+        Dim precio = Filas("SELECT IDRepuesto, Venta FROM PrecioRepuesto WHERE IDPrecio = 1010")(0)
+        Assert.Equal({"1010", "45"}, {CStr(precio(0)), CStr(precio(1))})
     End Sub
 
     <Fact>
